@@ -458,6 +458,11 @@ Partial Class Form1
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.Filter = "8085 files (*.8085)|*.8085"
+        '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.Filter = "8085 files (*.8085)|*.8085"
         '
         'Timer4
         '

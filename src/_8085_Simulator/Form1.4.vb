@@ -7,15 +7,16 @@ Partial Public Class Form1
     Public mstart As Long
     Public mstart1 As Long
     ''' <summary>
-    ''' Memory is indexed by absolute address, in the range mmin..mmax.
+    ''' Memory is indexed by absolute address, in the range mmin..mmax. It holds every 16-bit
+    ''' address and the 416 cells of the last page the map can show from FFFFh.
     ''' </summary>
-    Public m() As Long
+    Public m(65535 + 416) As Long
     ''' <summary>
     ''' Marks addresses that have been written or that hold non-zero data.
     ''' </summary>
-    Public musing() As Boolean
+    Public musing(65535 + 416) As Boolean
     Public executing As Long
-    Private list1() As Person
+    Private list1(12999) As Person
     Public A As Long
     Public PSW As Long
     Public PCH As Long
@@ -38,6 +39,10 @@ Partial Public Class Form1
     Public MODDE As Boolean
     Public MSTATE As Boolean
     Public ESTATE As Boolean
+    ''' <summary>
+    ''' The window's size with the memory map and the instruction list shown.
+    ''' </summary>
+    Public FULLSIZE As Size
 
     Public Sub openfile(ByVal filePath As String)
         Dim emptyArgs As System.EventArgs
@@ -104,9 +109,8 @@ Partial Public Class Form1
         End If
         count = 9
         count += 1
-        ' Field 10 overwrites filePath with its numeric value, so the window title set at the end
-        ' shows that value instead of the path that was opened.
-        filePath = Val(parts(count))
+        ' Field 10 is the accumulator.
+        A = Val(parts(count))
         count += 1
         B = Val(parts(count))
         count += 1
@@ -205,6 +209,43 @@ L0:
         mstart = VScrollBar1.Value
         upmem(mstart)
     End Sub
+    ''' <summary>
+    ''' Shows the 416 bytes from start in TextBox1..TextBox416, sixteen a row, with the row
+    ''' addresses in TextBox417..TextBox442. Each cell takes its colour from the INDICATIONS legend:
+    ''' TextBox483 where musing is set, TextBox484 at the address Timer2 is executing, TextBox485
+    ''' otherwise. The cells' LostFocus handlers write back from mstart1.
+    ''' </summary>
+    Public Sub upmem(ByVal start As Long)
+        Dim address As Long
+        Dim cell As System.Windows.Forms.TextBox
+        mstart1 = start
+        For k As Integer = 1 To 416
+            address = start + k - 1
+            cell = TextBox(k)
+            cell.Text = tohex(m(address))
+            If Timer2.Enabled And address = executing Then
+                cell.BackColor = TextBox484.BackColor
+            ElseIf musing(address) Then
+                cell.BackColor = TextBox483.BackColor
+            Else
+                cell.BackColor = TextBox485.BackColor
+            End If
+        Next
+        For k As Integer = 417 To 442
+            TextBox(k).Text = tohex(start + (k - 417) * 16)
+        Next
+    End Sub
+    ''' <summary>
+    ''' The text box named TextBoxk in the Controls collection of the panel that holds it. The
+    ''' panels are searched, not the form, because the designer's VScrollBar1 settings raise
+    ''' ValueChanged, and so upmem, before the panels are added to the form.
+    ''' </summary>
+    Public Function TextBox(ByVal k As Integer) As System.Windows.Forms.TextBox
+        For Each panel As Control In {FlowLayoutPanel1, FlowLayoutPanel2, FlowLayoutPanel3, FlowLayoutPanel4}
+            If panel.Controls.ContainsKey("TextBox" & k) Then Return panel.Controls("TextBox" & k)
+        Next
+        Return Nothing
+    End Function
     Private Sub Timer1_Tick(sender As System.Object, ev As System.EventArgs) Handles Timer1.Tick
         Main2.Text = UCase(Main2.Text)
         ' Keeps the caret at position 30, which is the end of any entry up to that length, so
@@ -213,6 +254,7 @@ L0:
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, ev As System.EventArgs) Handles MyBase.Load
+        FULLSIZE = Me.Size
         MSTATE = True
         ESTATE = True
         ' Settings field 2 = 1 with no file argument selects the compact keypad-only layout.
@@ -492,6 +534,172 @@ L0:
             End If
 
         End If
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button4.Click
+        exexcute(TOINT(TextBox487.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Runs one instruction a tick in advanced mode. When executing reaches 0 or 1 the run ends
+    ''' as EXECUTEMODE ends.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Timer2.Tick
+        EXECUTEINST()
+        upmem(mstart1)
+        SETFO(executing)
+        If executing = 0 Or executing = 1 Then
+            Timer2.Enabled = False
+            EXECUTEMODE()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Selects the row of the instruction list that holds the given address.
+    ''' </summary>
+    Public Sub SETFO(ByVal address As Long)
+        For k As Integer = 0 To 12999
+            If list1(k).address = tohex(address) Then
+                DataGridView1.ClearSelection()
+                DataGridView1.Rows(k).Selected = True
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Timer3.Tick
+        TextBox460.Text = "FC=" & If(FC, 1, 0)
+        TextBox461.Text = "FS=" & If(FS, 1, 0)
+        TextBox462.Text = "FZ=" & If(FZ, 1, 0)
+        TextBox463.Text = "FP=" & If(FP, 1, 0)
+        TextBox464.Text = "FA=" & If(FA, 1, 0)
+        TextBox465.Text = "A=" & tohex(A)
+        TextBox466.Text = "PSW=" & tohex(PSW)
+        TextBox467.Text = "PCH=" & tohex(PCH)
+        TextBox468.Text = "PCL=" & tohex(PCL)
+        TextBox469.Text = "SPH=" & tohex(SPH)
+        TextBox470.Text = "SPL=" & tohex(SPL)
+        TextBox471.Text = "H=" & tohex(H)
+        TextBox472.Text = "L=" & tohex(L)
+        TextBox473.Text = "D=" & tohex(D)
+        TextBox474.Text = "E=" & tohex(E)
+        TextBox475.Text = "B=" & tohex(B)
+        TextBox476.Text = "C=" & tohex(C)
+        TextBox477.Text = "M=" & tohex(MM)
+    End Sub
+
+    ''' <summary>
+    ''' RES: a run stops, the registers and flags go to 0 and the kit shows its prompt.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button1.Click
+        Timer2.Enabled = False
+        A = 0 : B = 0 : C = 0 : D = 0 : E = 0 : H = 0 : L = 0 : MM = 0
+        PSW = 0 : PCH = 0 : PCL = 0 : SPH = 0 : SPL = 0
+        FC = False : FA = False : FZ = False : FS = False : FP = False
+        ' With executing at 0, EXECUTEMODE only runs its closing lines: the prompt and Button4's
+        ' stopped picture.
+        executing = 0
+        EXECUTEMODE()
+        upmem(mstart1)
+    End Sub
+
+    ''' <summary>
+    ''' INT: stops a program that Timer2 is running where it is, keeping registers and memory.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button2.Click
+        If Timer2.Enabled Then
+            Timer2.Enabled = False
+            executing = 0
+            EXECUTEMODE()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clears memory mmin..mmax, the used marks, the instruction list and the labels.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button5.Click
+        For address As Long = mmin To mmax
+            m(address) = 0
+        Next
+        Array.Clear(musing, 0, musing.Length)
+        For Each row As Person In list1
+            row.Labels = ""
+            row.mnemonic = ""
+            row.mcode = ""
+        Next
+        Array.Clear(LABELS, 0, LABELS.Length)
+        LABELSP = 0
+        dv(1)
+        upmem(mstart1)
+    End Sub
+
+    ''' <summary>
+    ''' Stores the machine code of every row that has some into memory from that row's address.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button3.Click
+        Dim address As Long
+        For Each row As Person In list1
+            If Len(row.mcode) > 0 Then
+                address = TOINT(row.address)
+                For Each code As String In Split(row.mcode, ",")
+                    m(address) = TOINT(code)
+                    musing(address) = True
+                    address += 1
+                Next
+            End If
+        Next
+        upmem(mstart1)
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button6.Click
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then savefile(SaveFileDialog1.FileName)
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button9.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then openfile(OpenFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the record that openfile reads: the address range, the rate, the start address, the
+    ''' map's page, the flags as 1 or 0, the registers, then the memory bytes in hex, and ';'.
+    ''' </summary>
+    Public Sub savefile(ByVal filePath As String)
+        Dim fields As New List(Of String)
+        fields.AddRange({VScrollBar1.Minimum, VScrollBar1.Maximum, NumericUpDown1.Value, TextBox487.Text, mstart1})
+        For Each flag As Boolean In {FC, FZ, FS, FP, FA}
+            fields.Add(If(flag, 1, 0))
+        Next
+        For Each register As Long In {A, B, C, D, E, H, L, MM, PSW, PCH, PCL, SPH, SPL}
+            fields.Add(register)
+        Next
+        For address As Long = VScrollBar1.Minimum To VScrollBar1.Maximum
+            fields.Add(tohex(m(address)))
+        Next
+        System.IO.File.WriteAllText(filePath, String.Join(",", fields) & ",;")
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button10.Click
+        MSTATE = Not MSTATE
+        Button10.BackgroundImage = If(MSTATE, Button13.BackgroundImage, Button12.BackgroundImage)
+        Timer4.Enabled = True
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button11.Click
+        ESTATE = Not ESTATE
+        Button11.BackgroundImage = If(ESTATE, Button15.BackgroundImage, Button14.BackgroundImage)
+        Timer4.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Moves the window's width toward the full width or the keypad's 451 (MSTATE) and its height
+    ''' toward the full height or the keypad's 175 (ESTATE), a step a tick.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Timer4.Tick
+        Dim width As Integer = If(MSTATE, FULLSIZE.Width, 451)
+        Dim height As Integer = If(ESTATE, FULLSIZE.Height, 175)
+        Me.Width += Math.Max(-20, Math.Min(20, width - Me.Width))
+        Me.Height += Math.Max(-20, Math.Min(20, height - Me.Height))
+        If Me.Width = width And Me.Height = height Then Timer4.Enabled = False
     End Sub
 End Class
 End Namespace

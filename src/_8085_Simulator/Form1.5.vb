@@ -2,7 +2,7 @@ Namespace _8085_Simulator
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public LABELS(,) As String
+    Public LABELS(1, 12999) As String
     Public LABELSP As Long
     '******************************************
     '******************************************
@@ -307,6 +307,380 @@ Partial Public Class Form1
         Main2.Text = "#"
         Main1.Text = "Micro 85 EB"
         Button4.BackgroundImage = Button8.BackgroundImage
+    End Sub
+
+    ''' <summary>
+    ''' Executes the one instruction at executing and leaves executing at the next instruction, or at
+    ''' the target of a jump, call, return, RST or PCHL. HLT sets executing to 0, which ends the run.
+    ''' Afterwards PSW, MM, PCH and PCL agree with the flags, HL and executing.
+    ''' </summary>
+    Public Sub EXECUTEINST()
+        Dim op, lo, hi, adr, v As Long
+        Dim carry As Boolean
+        op = m(executing)
+        lo = m((executing + 1) And &HFFFF)
+        hi = m((executing + 2) And &HFFFF)
+        adr = hi * 256 + lo
+        executing = (executing + OPLENGTH(op)) And &HFFFF
+
+        Select Case op
+            Case &H76
+                executing = 0
+            Case &H40 To &H7F
+                SETREG((op \ 8) And 7, GETREG(op And 7))
+            Case &H80 To &HBF
+                ALU((op \ 8) And 7, GETREG(op And 7))
+            Case &HC6, &HCE, &HD6, &HDE, &HE6, &HEE, &HF6, &HFE
+                ALU((op \ 8) And 7, lo)
+            Case &H6, &HE, &H16, &H1E, &H26, &H2E, &H36, &H3E
+                SETREG((op \ 8) And 7, lo)
+            Case &H4, &HC, &H14, &H1C, &H24, &H2C, &H34, &H3C
+                v = (GETREG((op \ 8) And 7) + 1) And &HFF
+                FA = (v And &HF) = 0
+                SETZSP(v)
+                SETREG((op \ 8) And 7, v)
+            Case &H5, &HD, &H15, &H1D, &H25, &H2D, &H35, &H3D
+                ' Adds FFh as the 8085 does, so AC is the carry out of bit 3 (no borrow from bit 4).
+                v = (GETREG((op \ 8) And 7) + &HFF) And &HFF
+                FA = (v And &HF) <> &HF
+                SETZSP(v)
+                SETREG((op \ 8) And 7, v)
+
+            Case &H1, &H11, &H21, &H31
+                SETPAIR(op \ 16, adr)
+            Case &H3, &H13, &H23, &H33
+                v = GETPAIR(op \ 16)
+                SETPAIR(op \ 16, INX(v \ 256, v Mod 256, op = &H23) And &HFFFF)
+            Case &HB, &H1B, &H2B, &H3B
+                ' DCX would read m(-1) for MM when HL wraps from 0000h, so MODE stays off then.
+                v = GETPAIR(op \ 16)
+                SETPAIR(op \ 16, DCX(v \ 256, v Mod 256, (op = &H2B) And (v <> 0)) And &HFFFF)
+            Case &H9, &H19, &H29, &H39
+                v = GETPAIR(2) + GETPAIR(op \ 16)
+                FC = v > &HFFFF
+                SETPAIR(2, v And &HFFFF)
+
+            Case &H2, &H12
+                WRITEMEM(GETPAIR(op \ 16), A)
+            Case &HA, &H1A
+                A = m(GETPAIR(op \ 16))
+            Case &H32
+                WRITEMEM(adr, A)
+            Case &H3A
+                A = m(adr)
+            Case &H22
+                WRITEMEM(adr, L)
+                WRITEMEM(adr + 1, H)
+            Case &H2A
+                L = m(adr)
+                H = m((adr + 1) And &HFFFF)
+            Case &HEB
+                v = H
+                H = D
+                D = v
+                v = L
+                L = E
+                E = v
+
+            Case &H7
+                FC = A > &H7F
+                A = ((A * 2) Or (A \ 128)) And &HFF
+            Case &HF
+                FC = (A And 1) = 1
+                A = (A \ 2) Or ((A And 1) * 128)
+            Case &H17
+                v = If(FC, 1, 0)
+                FC = A > &H7F
+                A = ((A * 2) And &HFF) Or v
+            Case &H1F
+                v = If(FC, 128, 0)
+                FC = (A And 1) = 1
+                A = (A \ 2) Or v
+            Case &H27
+                v = 0
+                If (A And &HF) > 9 Or FA Then v = 6
+                carry = FC Or A > &H99
+                If carry Then v = v + &H60
+                A = ADDER(A, v, False)
+                FC = carry
+                SETZSP(A)
+            Case &H2F
+                A = A Xor &HFF
+            Case &H37
+                FC = True
+            Case &H3F
+                FC = Not FC
+
+            Case &HC3
+                executing = adr
+            Case &HC2, &HCA, &HD2, &HDA, &HE2, &HEA, &HF2, &HFA
+                If CONDITION((op \ 8) And 7) Then executing = adr
+            Case &HCD
+                PUSHWORD(executing)
+                executing = adr
+            Case &HC4, &HCC, &HD4, &HDC, &HE4, &HEC, &HF4, &HFC
+                If CONDITION((op \ 8) And 7) Then
+                    PUSHWORD(executing)
+                    executing = adr
+                End If
+            Case &HC9
+                executing = POPWORD()
+            Case &HC0, &HC8, &HD0, &HD8, &HE0, &HE8, &HF0, &HF8
+                If CONDITION((op \ 8) And 7) Then executing = POPWORD()
+            Case &HC7, &HCF, &HD7, &HDF, &HE7, &HEF, &HF7, &HFF
+                PUSHWORD(executing)
+                executing = op And &H38
+            Case &HE9
+                executing = GETPAIR(2)
+
+            Case &HC5, &HD5, &HE5
+                PUSHWORD(GETPAIR((op \ 16) And 3))
+            Case &HF5
+                PUSHWORD(A * 256 + FLAGBYTE())
+            Case &HC1, &HD1, &HE1
+                SETPAIR((op \ 16) And 3, POPWORD())
+            Case &HF1
+                v = POPWORD()
+                A = v \ 256
+                SETFLAGS(v Mod 256)
+            Case &HE3
+                v = GETPAIR(3)
+                lo = m(v)
+                hi = m((v + 1) And &HFFFF)
+                WRITEMEM(v, L)
+                WRITEMEM(v + 1, H)
+                L = lo
+                H = hi
+            Case &HF9
+                SETPAIR(3, GETPAIR(2))
+
+            Case Else
+                ' NOP, EI, DI, RIM, SIM, IN, OUT and the unnamed codes change nothing here; their
+                ' length is already counted by OPLENGTH.
+        End Select
+
+        PSW = FLAGBYTE()
+        MM = m(H * 256 + L)
+        PCH = executing \ 256
+        PCL = executing Mod 256
+    End Sub
+
+    ''' <summary>
+    ''' Returns a hex digit as four binary digits, e.g. "A" gives "1010" and "3" gives "0011".
+    ''' </summary>
+    Public Function tobcd(ByVal digit As String) As String
+        Return Convert.ToString(TOINT(digit) And &HF, 2).PadLeft(4, "0"c)
+    End Function
+
+    ''' <summary>
+    ''' Bytes taken by an opcode: 3 for a 16-bit operand, 2 for MVI, the immediates, IN and OUT.
+    ''' </summary>
+    Private Function OPLENGTH(ByVal op As Long) As Long
+        Select Case op
+            Case &H1, &H11, &H21, &H31, &H22, &H2A, &H32, &H3A, &HC3, &HCD, _
+                 &HC2, &HCA, &HD2, &HDA, &HE2, &HEA, &HF2, &HFA, _
+                 &HC4, &HCC, &HD4, &HDC, &HE4, &HEC, &HF4, &HFC
+                Return 3
+            Case &H6, &HE, &H16, &H1E, &H26, &H2E, &H36, &H3E, _
+                 &HC6, &HCE, &HD6, &HDE, &HE6, &HEE, &HF6, &HFE, &HD3, &HDB
+                Return 2
+            Case Else
+                Return 1
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Register by its 3-bit code: B=0, C=1, D=2, E=3, H=4, L=5, M=6, A=7.
+    ''' </summary>
+    Private Function GETREG(ByVal code As Long) As Long
+        Select Case code
+            Case 0
+                Return B
+            Case 1
+                Return C
+            Case 2
+                Return D
+            Case 3
+                Return E
+            Case 4
+                Return H
+            Case 5
+                Return L
+            Case 6
+                Return m(H * 256 + L)
+            Case Else
+                Return A
+        End Select
+    End Function
+
+    Private Sub SETREG(ByVal code As Long, ByVal v As Long)
+        Select Case code
+            Case 0
+                B = v
+            Case 1
+                C = v
+            Case 2
+                D = v
+            Case 3
+                E = v
+            Case 4
+                H = v
+            Case 5
+                L = v
+            Case 6
+                WRITEMEM(H * 256 + L, v)
+            Case Else
+                A = v
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Register pair by its 2-bit code: BC=0, DE=1, HL=2, SP=3.
+    ''' </summary>
+    Private Function GETPAIR(ByVal pair As Long) As Long
+        Select Case pair
+            Case 0
+                Return B * 256 + C
+            Case 1
+                Return D * 256 + E
+            Case 2
+                Return H * 256 + L
+            Case Else
+                Return SPH * 256 + SPL
+        End Select
+    End Function
+
+    Private Sub SETPAIR(ByVal pair As Long, ByVal v As Long)
+        Select Case pair
+            Case 0
+                B = v \ 256
+                C = v Mod 256
+            Case 1
+                D = v \ 256
+                E = v Mod 256
+            Case 2
+                H = v \ 256
+                L = v Mod 256
+            Case Else
+                SPH = v \ 256
+                SPL = v Mod 256
+        End Select
+    End Sub
+
+    Private Sub WRITEMEM(ByVal adr As Long, ByVal v As Long)
+        adr = adr And &HFFFF
+        m(adr) = v
+        musing(adr) = True
+    End Sub
+
+    Private Sub PUSHWORD(ByVal v As Long)
+        Dim sp As Long = GETPAIR(3)
+        WRITEMEM(sp - 1, v \ 256)
+        WRITEMEM(sp - 2, v Mod 256)
+        SETPAIR(3, (sp - 2) And &HFFFF)
+    End Sub
+
+    Private Function POPWORD() As Long
+        Dim sp As Long = GETPAIR(3)
+        POPWORD = m(sp) + m((sp + 1) And &HFFFF) * 256
+        SETPAIR(3, (sp + 2) And &HFFFF)
+    End Function
+
+    ''' <summary>
+    ''' Arithmetic and logic group by its 3-bit code: ADD=0, ADC=1, SUB=2, SBB=3, ANA=4, XRA=5,
+    ''' ORA=6, CMP=7. CMP sets the flags of SUB and leaves A as it is.
+    ''' </summary>
+    Private Sub ALU(ByVal kind As Long, ByVal v As Long)
+        Dim result As Long
+        Select Case kind
+            Case 0, 1
+                result = ADDER(A, v, (kind = 1) And FC)
+            Case 2, 3, 7
+                ' A plus the complement of v, as the 8085 subtracts: CY is then the borrow, and AC
+                ' is the carry out of bit 3, i.e. set when there is no borrow from bit 4 (Intel).
+                result = ADDER(A, v Xor &HFF, Not ((kind = 3) And FC))
+                FC = Not FC
+            Case 4
+                result = A And v
+                FA = ((A Or v) And 8) <> 0
+                FC = False
+            Case 5
+                result = A Xor v
+                FA = False
+                FC = False
+            Case Else
+                result = A Or v
+                FA = False
+                FC = False
+        End Select
+        SETZSP(result)
+        If kind <> 7 Then A = result
+    End Sub
+
+    ''' <summary>
+    ''' Returns the low byte of x + y + carry, setting CY from bit 7 and AC from bit 3.
+    ''' </summary>
+    Private Function ADDER(ByVal x As Long, ByVal y As Long, ByVal carry As Boolean) As Long
+        Dim cin As Long = If(carry, 1, 0)
+        FA = (x And &HF) + (y And &HF) + cin > &HF
+        FC = x + y + cin > &HFF
+        Return (x + y + cin) And &HFF
+    End Function
+
+    Private Sub SETZSP(ByVal result As Long)
+        Dim ones As Long = 0
+        Dim bits As Long = result
+        While bits > 0
+            ones = ones + (bits And 1)
+            bits = bits \ 2
+        End While
+        FZ = result = 0
+        FS = result > &H7F
+        FP = ones Mod 2 = 0
+    End Sub
+
+    ''' <summary>
+    ''' Condition by its 3-bit code: NZ=0, Z=1, NC=2, C=3, PO=4, PE=5, P=6, M=7.
+    ''' </summary>
+    Private Function CONDITION(ByVal code As Long) As Boolean
+        Select Case code
+            Case 0
+                Return Not FZ
+            Case 1
+                Return FZ
+            Case 2
+                Return Not FC
+            Case 3
+                Return FC
+            Case 4
+                Return Not FP
+            Case 5
+                Return FP
+            Case 6
+                Return Not FS
+            Case Else
+                Return FS
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' The flag byte: S bit 7, Z bit 6, AC bit 4, P bit 2, CY bit 0, with bit 1 always 1.
+    ''' </summary>
+    Private Function FLAGBYTE() As Long
+        FLAGBYTE = 2
+        If FS Then FLAGBYTE += 128
+        If FZ Then FLAGBYTE += 64
+        If FA Then FLAGBYTE += 16
+        If FP Then FLAGBYTE += 4
+        If FC Then FLAGBYTE += 1
+    End Function
+
+    Private Sub SETFLAGS(ByVal flags As Long)
+        FS = (flags And 128) <> 0
+        FZ = (flags And 64) <> 0
+        FA = (flags And 16) <> 0
+        FP = (flags And 4) <> 0
+        FC = (flags And 1) <> 0
     End Sub
 
 

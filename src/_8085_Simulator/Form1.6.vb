@@ -506,7 +506,7 @@ Partial Public Class Form1
             mnemonic = "ANA E"
         End If
         If (a = "A4") Then
-            mnemonic = "ANA H "
+            mnemonic = "ANA H"
         End If
         If (a = "A5") Then
             mnemonic = "ANA L"

@@ -996,9 +996,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This is the highest offset handled here, 342. m must hold at least mstart1 + 343 elements
-    ''' for this box to write without going out of range. With mstart1 = 256, that means m(598) must
-    ''' exist.
+    ''' Offset 342. m must hold at least mstart1 + 343 elements for this box to write without going
+    ''' out of range. With mstart1 = 256, that means m(598) must exist.
     ''' </summary>
     Private Sub TextBox343_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox343.LostFocus
 
@@ -1012,6 +1011,538 @@ Partial Public Class Form1
             musing(mstart1 + 342) = True
         End If
 
+    End Sub
+
+    Private Sub TextBox344_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox344.LostFocus
+        If TOINT(TextBox344.Text) > 0 And TOINT(TextBox344.Text) < 256 Then
+            m(mstart1 + 343) = TOINT(TextBox344.Text)
+            musing(mstart1 + 343) = True
+        End If
+    End Sub
+
+    Private Sub TextBox345_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox345.LostFocus
+        If TOINT(TextBox345.Text) > 0 And TOINT(TextBox345.Text) < 256 Then
+            m(mstart1 + 344) = TOINT(TextBox345.Text)
+            musing(mstart1 + 344) = True
+        End If
+    End Sub
+
+    Private Sub TextBox346_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox346.LostFocus
+        If TOINT(TextBox346.Text) > 0 And TOINT(TextBox346.Text) < 256 Then
+            m(mstart1 + 345) = TOINT(TextBox346.Text)
+            musing(mstart1 + 345) = True
+        End If
+    End Sub
+
+    Private Sub TextBox347_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox347.LostFocus
+        If TOINT(TextBox347.Text) > 0 And TOINT(TextBox347.Text) < 256 Then
+            m(mstart1 + 346) = TOINT(TextBox347.Text)
+            musing(mstart1 + 346) = True
+        End If
+    End Sub
+
+    Private Sub TextBox348_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox348.LostFocus
+        If TOINT(TextBox348.Text) > 0 And TOINT(TextBox348.Text) < 256 Then
+            m(mstart1 + 347) = TOINT(TextBox348.Text)
+            musing(mstart1 + 347) = True
+        End If
+    End Sub
+
+    Private Sub TextBox349_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox349.LostFocus
+        If TOINT(TextBox349.Text) > 0 And TOINT(TextBox349.Text) < 256 Then
+            m(mstart1 + 348) = TOINT(TextBox349.Text)
+            musing(mstart1 + 348) = True
+        End If
+    End Sub
+
+    Private Sub TextBox350_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox350.LostFocus
+        If TOINT(TextBox350.Text) > 0 And TOINT(TextBox350.Text) < 256 Then
+            m(mstart1 + 349) = TOINT(TextBox350.Text)
+            musing(mstart1 + 349) = True
+        End If
+    End Sub
+
+    Private Sub TextBox351_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox351.LostFocus
+        If TOINT(TextBox351.Text) > 0 And TOINT(TextBox351.Text) < 256 Then
+            m(mstart1 + 350) = TOINT(TextBox351.Text)
+            musing(mstart1 + 350) = True
+        End If
+    End Sub
+
+    Private Sub TextBox352_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox352.LostFocus
+        If TOINT(TextBox352.Text) > 0 And TOINT(TextBox352.Text) < 256 Then
+            m(mstart1 + 351) = TOINT(TextBox352.Text)
+            musing(mstart1 + 351) = True
+        End If
+    End Sub
+
+    Private Sub TextBox353_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox353.LostFocus
+        If TOINT(TextBox353.Text) > 0 And TOINT(TextBox353.Text) < 256 Then
+            m(mstart1 + 352) = TOINT(TextBox353.Text)
+            musing(mstart1 + 352) = True
+        End If
+    End Sub
+
+    Private Sub TextBox354_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox354.LostFocus
+        If TOINT(TextBox354.Text) > 0 And TOINT(TextBox354.Text) < 256 Then
+            m(mstart1 + 353) = TOINT(TextBox354.Text)
+            musing(mstart1 + 353) = True
+        End If
+    End Sub
+
+    Private Sub TextBox355_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox355.LostFocus
+        If TOINT(TextBox355.Text) > 0 And TOINT(TextBox355.Text) < 256 Then
+            m(mstart1 + 354) = TOINT(TextBox355.Text)
+            musing(mstart1 + 354) = True
+        End If
+    End Sub
+
+    Private Sub TextBox356_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox356.LostFocus
+        If TOINT(TextBox356.Text) > 0 And TOINT(TextBox356.Text) < 256 Then
+            m(mstart1 + 355) = TOINT(TextBox356.Text)
+            musing(mstart1 + 355) = True
+        End If
+    End Sub
+
+    Private Sub TextBox357_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox357.LostFocus
+        If TOINT(TextBox357.Text) > 0 And TOINT(TextBox357.Text) < 256 Then
+            m(mstart1 + 356) = TOINT(TextBox357.Text)
+            musing(mstart1 + 356) = True
+        End If
+    End Sub
+
+    Private Sub TextBox358_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox358.LostFocus
+        If TOINT(TextBox358.Text) > 0 And TOINT(TextBox358.Text) < 256 Then
+            m(mstart1 + 357) = TOINT(TextBox358.Text)
+            musing(mstart1 + 357) = True
+        End If
+    End Sub
+
+    Private Sub TextBox359_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox359.LostFocus
+        If TOINT(TextBox359.Text) > 0 And TOINT(TextBox359.Text) < 256 Then
+            m(mstart1 + 358) = TOINT(TextBox359.Text)
+            musing(mstart1 + 358) = True
+        End If
+    End Sub
+
+    Private Sub TextBox360_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox360.LostFocus
+        If TOINT(TextBox360.Text) > 0 And TOINT(TextBox360.Text) < 256 Then
+            m(mstart1 + 359) = TOINT(TextBox360.Text)
+            musing(mstart1 + 359) = True
+        End If
+    End Sub
+
+    Private Sub TextBox361_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox361.LostFocus
+        If TOINT(TextBox361.Text) > 0 And TOINT(TextBox361.Text) < 256 Then
+            m(mstart1 + 360) = TOINT(TextBox361.Text)
+            musing(mstart1 + 360) = True
+        End If
+    End Sub
+
+    Private Sub TextBox362_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox362.LostFocus
+        If TOINT(TextBox362.Text) > 0 And TOINT(TextBox362.Text) < 256 Then
+            m(mstart1 + 361) = TOINT(TextBox362.Text)
+            musing(mstart1 + 361) = True
+        End If
+    End Sub
+
+    Private Sub TextBox363_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox363.LostFocus
+        If TOINT(TextBox363.Text) > 0 And TOINT(TextBox363.Text) < 256 Then
+            m(mstart1 + 362) = TOINT(TextBox363.Text)
+            musing(mstart1 + 362) = True
+        End If
+    End Sub
+
+    Private Sub TextBox364_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox364.LostFocus
+        If TOINT(TextBox364.Text) > 0 And TOINT(TextBox364.Text) < 256 Then
+            m(mstart1 + 363) = TOINT(TextBox364.Text)
+            musing(mstart1 + 363) = True
+        End If
+    End Sub
+
+    Private Sub TextBox365_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox365.LostFocus
+        If TOINT(TextBox365.Text) > 0 And TOINT(TextBox365.Text) < 256 Then
+            m(mstart1 + 364) = TOINT(TextBox365.Text)
+            musing(mstart1 + 364) = True
+        End If
+    End Sub
+
+    Private Sub TextBox366_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox366.LostFocus
+        If TOINT(TextBox366.Text) > 0 And TOINT(TextBox366.Text) < 256 Then
+            m(mstart1 + 365) = TOINT(TextBox366.Text)
+            musing(mstart1 + 365) = True
+        End If
+    End Sub
+
+    Private Sub TextBox367_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox367.LostFocus
+        If TOINT(TextBox367.Text) > 0 And TOINT(TextBox367.Text) < 256 Then
+            m(mstart1 + 366) = TOINT(TextBox367.Text)
+            musing(mstart1 + 366) = True
+        End If
+    End Sub
+
+    Private Sub TextBox368_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox368.LostFocus
+        If TOINT(TextBox368.Text) > 0 And TOINT(TextBox368.Text) < 256 Then
+            m(mstart1 + 367) = TOINT(TextBox368.Text)
+            musing(mstart1 + 367) = True
+        End If
+    End Sub
+
+    Private Sub TextBox369_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox369.LostFocus
+        If TOINT(TextBox369.Text) > 0 And TOINT(TextBox369.Text) < 256 Then
+            m(mstart1 + 368) = TOINT(TextBox369.Text)
+            musing(mstart1 + 368) = True
+        End If
+    End Sub
+
+    Private Sub TextBox370_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox370.LostFocus
+        If TOINT(TextBox370.Text) > 0 And TOINT(TextBox370.Text) < 256 Then
+            m(mstart1 + 369) = TOINT(TextBox370.Text)
+            musing(mstart1 + 369) = True
+        End If
+    End Sub
+
+    Private Sub TextBox371_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox371.LostFocus
+        If TOINT(TextBox371.Text) > 0 And TOINT(TextBox371.Text) < 256 Then
+            m(mstart1 + 370) = TOINT(TextBox371.Text)
+            musing(mstart1 + 370) = True
+        End If
+    End Sub
+
+    Private Sub TextBox372_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox372.LostFocus
+        If TOINT(TextBox372.Text) > 0 And TOINT(TextBox372.Text) < 256 Then
+            m(mstart1 + 371) = TOINT(TextBox372.Text)
+            musing(mstart1 + 371) = True
+        End If
+    End Sub
+
+    Private Sub TextBox373_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox373.LostFocus
+        If TOINT(TextBox373.Text) > 0 And TOINT(TextBox373.Text) < 256 Then
+            m(mstart1 + 372) = TOINT(TextBox373.Text)
+            musing(mstart1 + 372) = True
+        End If
+    End Sub
+
+    Private Sub TextBox374_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox374.LostFocus
+        If TOINT(TextBox374.Text) > 0 And TOINT(TextBox374.Text) < 256 Then
+            m(mstart1 + 373) = TOINT(TextBox374.Text)
+            musing(mstart1 + 373) = True
+        End If
+    End Sub
+
+    Private Sub TextBox375_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox375.LostFocus
+        If TOINT(TextBox375.Text) > 0 And TOINT(TextBox375.Text) < 256 Then
+            m(mstart1 + 374) = TOINT(TextBox375.Text)
+            musing(mstart1 + 374) = True
+        End If
+    End Sub
+
+    Private Sub TextBox376_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox376.LostFocus
+        If TOINT(TextBox376.Text) > 0 And TOINT(TextBox376.Text) < 256 Then
+            m(mstart1 + 375) = TOINT(TextBox376.Text)
+            musing(mstart1 + 375) = True
+        End If
+    End Sub
+
+    Private Sub TextBox377_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox377.LostFocus
+        If TOINT(TextBox377.Text) > 0 And TOINT(TextBox377.Text) < 256 Then
+            m(mstart1 + 376) = TOINT(TextBox377.Text)
+            musing(mstart1 + 376) = True
+        End If
+    End Sub
+
+    Private Sub TextBox378_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox378.LostFocus
+        If TOINT(TextBox378.Text) > 0 And TOINT(TextBox378.Text) < 256 Then
+            m(mstart1 + 377) = TOINT(TextBox378.Text)
+            musing(mstart1 + 377) = True
+        End If
+    End Sub
+
+    Private Sub TextBox379_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox379.LostFocus
+        If TOINT(TextBox379.Text) > 0 And TOINT(TextBox379.Text) < 256 Then
+            m(mstart1 + 378) = TOINT(TextBox379.Text)
+            musing(mstart1 + 378) = True
+        End If
+    End Sub
+
+    Private Sub TextBox380_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox380.LostFocus
+        If TOINT(TextBox380.Text) > 0 And TOINT(TextBox380.Text) < 256 Then
+            m(mstart1 + 379) = TOINT(TextBox380.Text)
+            musing(mstart1 + 379) = True
+        End If
+    End Sub
+
+    Private Sub TextBox381_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox381.LostFocus
+        If TOINT(TextBox381.Text) > 0 And TOINT(TextBox381.Text) < 256 Then
+            m(mstart1 + 380) = TOINT(TextBox381.Text)
+            musing(mstart1 + 380) = True
+        End If
+    End Sub
+
+    Private Sub TextBox382_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox382.LostFocus
+        If TOINT(TextBox382.Text) > 0 And TOINT(TextBox382.Text) < 256 Then
+            m(mstart1 + 381) = TOINT(TextBox382.Text)
+            musing(mstart1 + 381) = True
+        End If
+    End Sub
+
+    Private Sub TextBox383_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox383.LostFocus
+        If TOINT(TextBox383.Text) > 0 And TOINT(TextBox383.Text) < 256 Then
+            m(mstart1 + 382) = TOINT(TextBox383.Text)
+            musing(mstart1 + 382) = True
+        End If
+    End Sub
+
+    Private Sub TextBox384_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox384.LostFocus
+        If TOINT(TextBox384.Text) > 0 And TOINT(TextBox384.Text) < 256 Then
+            m(mstart1 + 383) = TOINT(TextBox384.Text)
+            musing(mstart1 + 383) = True
+        End If
+    End Sub
+
+    Private Sub TextBox385_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox385.LostFocus
+        If TOINT(TextBox385.Text) > 0 And TOINT(TextBox385.Text) < 256 Then
+            m(mstart1 + 384) = TOINT(TextBox385.Text)
+            musing(mstart1 + 384) = True
+        End If
+    End Sub
+
+    Private Sub TextBox386_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox386.LostFocus
+        If TOINT(TextBox386.Text) > 0 And TOINT(TextBox386.Text) < 256 Then
+            m(mstart1 + 385) = TOINT(TextBox386.Text)
+            musing(mstart1 + 385) = True
+        End If
+    End Sub
+
+    Private Sub TextBox387_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox387.LostFocus
+        If TOINT(TextBox387.Text) > 0 And TOINT(TextBox387.Text) < 256 Then
+            m(mstart1 + 386) = TOINT(TextBox387.Text)
+            musing(mstart1 + 386) = True
+        End If
+    End Sub
+
+    Private Sub TextBox388_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox388.LostFocus
+        If TOINT(TextBox388.Text) > 0 And TOINT(TextBox388.Text) < 256 Then
+            m(mstart1 + 387) = TOINT(TextBox388.Text)
+            musing(mstart1 + 387) = True
+        End If
+    End Sub
+
+    Private Sub TextBox389_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox389.LostFocus
+        If TOINT(TextBox389.Text) > 0 And TOINT(TextBox389.Text) < 256 Then
+            m(mstart1 + 388) = TOINT(TextBox389.Text)
+            musing(mstart1 + 388) = True
+        End If
+    End Sub
+
+    Private Sub TextBox390_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox390.LostFocus
+        If TOINT(TextBox390.Text) > 0 And TOINT(TextBox390.Text) < 256 Then
+            m(mstart1 + 389) = TOINT(TextBox390.Text)
+            musing(mstart1 + 389) = True
+        End If
+    End Sub
+
+    Private Sub TextBox391_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox391.LostFocus
+        If TOINT(TextBox391.Text) > 0 And TOINT(TextBox391.Text) < 256 Then
+            m(mstart1 + 390) = TOINT(TextBox391.Text)
+            musing(mstart1 + 390) = True
+        End If
+    End Sub
+
+    Private Sub TextBox392_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox392.LostFocus
+        If TOINT(TextBox392.Text) > 0 And TOINT(TextBox392.Text) < 256 Then
+            m(mstart1 + 391) = TOINT(TextBox392.Text)
+            musing(mstart1 + 391) = True
+        End If
+    End Sub
+
+    Private Sub TextBox393_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox393.LostFocus
+        If TOINT(TextBox393.Text) > 0 And TOINT(TextBox393.Text) < 256 Then
+            m(mstart1 + 392) = TOINT(TextBox393.Text)
+            musing(mstart1 + 392) = True
+        End If
+    End Sub
+
+    Private Sub TextBox394_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox394.LostFocus
+        If TOINT(TextBox394.Text) > 0 And TOINT(TextBox394.Text) < 256 Then
+            m(mstart1 + 393) = TOINT(TextBox394.Text)
+            musing(mstart1 + 393) = True
+        End If
+    End Sub
+
+    Private Sub TextBox395_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox395.LostFocus
+        If TOINT(TextBox395.Text) > 0 And TOINT(TextBox395.Text) < 256 Then
+            m(mstart1 + 394) = TOINT(TextBox395.Text)
+            musing(mstart1 + 394) = True
+        End If
+    End Sub
+
+    Private Sub TextBox396_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox396.LostFocus
+        If TOINT(TextBox396.Text) > 0 And TOINT(TextBox396.Text) < 256 Then
+            m(mstart1 + 395) = TOINT(TextBox396.Text)
+            musing(mstart1 + 395) = True
+        End If
+    End Sub
+
+    Private Sub TextBox397_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox397.LostFocus
+        If TOINT(TextBox397.Text) > 0 And TOINT(TextBox397.Text) < 256 Then
+            m(mstart1 + 396) = TOINT(TextBox397.Text)
+            musing(mstart1 + 396) = True
+        End If
+    End Sub
+
+    Private Sub TextBox398_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox398.LostFocus
+        If TOINT(TextBox398.Text) > 0 And TOINT(TextBox398.Text) < 256 Then
+            m(mstart1 + 397) = TOINT(TextBox398.Text)
+            musing(mstart1 + 397) = True
+        End If
+    End Sub
+
+    Private Sub TextBox399_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox399.LostFocus
+        If TOINT(TextBox399.Text) > 0 And TOINT(TextBox399.Text) < 256 Then
+            m(mstart1 + 398) = TOINT(TextBox399.Text)
+            musing(mstart1 + 398) = True
+        End If
+    End Sub
+
+    Private Sub TextBox400_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox400.LostFocus
+        If TOINT(TextBox400.Text) > 0 And TOINT(TextBox400.Text) < 256 Then
+            m(mstart1 + 399) = TOINT(TextBox400.Text)
+            musing(mstart1 + 399) = True
+        End If
+    End Sub
+
+    Private Sub TextBox401_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox401.LostFocus
+        If TOINT(TextBox401.Text) > 0 And TOINT(TextBox401.Text) < 256 Then
+            m(mstart1 + 400) = TOINT(TextBox401.Text)
+            musing(mstart1 + 400) = True
+        End If
+    End Sub
+
+    Private Sub TextBox402_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox402.LostFocus
+        If TOINT(TextBox402.Text) > 0 And TOINT(TextBox402.Text) < 256 Then
+            m(mstart1 + 401) = TOINT(TextBox402.Text)
+            musing(mstart1 + 401) = True
+        End If
+    End Sub
+
+    Private Sub TextBox403_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox403.LostFocus
+        If TOINT(TextBox403.Text) > 0 And TOINT(TextBox403.Text) < 256 Then
+            m(mstart1 + 402) = TOINT(TextBox403.Text)
+            musing(mstart1 + 402) = True
+        End If
+    End Sub
+
+    Private Sub TextBox404_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox404.LostFocus
+        If TOINT(TextBox404.Text) > 0 And TOINT(TextBox404.Text) < 256 Then
+            m(mstart1 + 403) = TOINT(TextBox404.Text)
+            musing(mstart1 + 403) = True
+        End If
+    End Sub
+
+    Private Sub TextBox405_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox405.LostFocus
+        If TOINT(TextBox405.Text) > 0 And TOINT(TextBox405.Text) < 256 Then
+            m(mstart1 + 404) = TOINT(TextBox405.Text)
+            musing(mstart1 + 404) = True
+        End If
+    End Sub
+
+    Private Sub TextBox406_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox406.LostFocus
+        If TOINT(TextBox406.Text) > 0 And TOINT(TextBox406.Text) < 256 Then
+            m(mstart1 + 405) = TOINT(TextBox406.Text)
+            musing(mstart1 + 405) = True
+        End If
+    End Sub
+
+    Private Sub TextBox407_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox407.LostFocus
+        If TOINT(TextBox407.Text) > 0 And TOINT(TextBox407.Text) < 256 Then
+            m(mstart1 + 406) = TOINT(TextBox407.Text)
+            musing(mstart1 + 406) = True
+        End If
+    End Sub
+
+    Private Sub TextBox408_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox408.LostFocus
+        If TOINT(TextBox408.Text) > 0 And TOINT(TextBox408.Text) < 256 Then
+            m(mstart1 + 407) = TOINT(TextBox408.Text)
+            musing(mstart1 + 407) = True
+        End If
+    End Sub
+
+    Private Sub TextBox409_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox409.LostFocus
+        If TOINT(TextBox409.Text) > 0 And TOINT(TextBox409.Text) < 256 Then
+            m(mstart1 + 408) = TOINT(TextBox409.Text)
+            musing(mstart1 + 408) = True
+        End If
+    End Sub
+
+    Private Sub TextBox410_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox410.LostFocus
+        If TOINT(TextBox410.Text) > 0 And TOINT(TextBox410.Text) < 256 Then
+            m(mstart1 + 409) = TOINT(TextBox410.Text)
+            musing(mstart1 + 409) = True
+        End If
+    End Sub
+
+    Private Sub TextBox411_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox411.LostFocus
+        If TOINT(TextBox411.Text) > 0 And TOINT(TextBox411.Text) < 256 Then
+            m(mstart1 + 410) = TOINT(TextBox411.Text)
+            musing(mstart1 + 410) = True
+        End If
+    End Sub
+
+    Private Sub TextBox412_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox412.LostFocus
+        If TOINT(TextBox412.Text) > 0 And TOINT(TextBox412.Text) < 256 Then
+            m(mstart1 + 411) = TOINT(TextBox412.Text)
+            musing(mstart1 + 411) = True
+        End If
+    End Sub
+
+    Private Sub TextBox413_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox413.LostFocus
+        If TOINT(TextBox413.Text) > 0 And TOINT(TextBox413.Text) < 256 Then
+            m(mstart1 + 412) = TOINT(TextBox413.Text)
+            musing(mstart1 + 412) = True
+        End If
+    End Sub
+
+    Private Sub TextBox414_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox414.LostFocus
+        If TOINT(TextBox414.Text) > 0 And TOINT(TextBox414.Text) < 256 Then
+            m(mstart1 + 413) = TOINT(TextBox414.Text)
+            musing(mstart1 + 413) = True
+        End If
+    End Sub
+
+    Private Sub TextBox415_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox415.LostFocus
+        If TOINT(TextBox415.Text) > 0 And TOINT(TextBox415.Text) < 256 Then
+            m(mstart1 + 414) = TOINT(TextBox415.Text)
+            musing(mstart1 + 414) = True
+        End If
+    End Sub
+
+    Private Sub TextBox416_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox416.LostFocus
+        If TOINT(TextBox416.Text) > 0 And TOINT(TextBox416.Text) < 256 Then
+            m(mstart1 + 415) = TOINT(TextBox416.Text)
+            musing(mstart1 + 415) = True
+        End If
+    End Sub
+
+    Private Sub TextBox417_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox417.LostFocus
+        If TOINT(TextBox417.Text) > 0 And TOINT(TextBox417.Text) < 256 Then
+            m(mstart1 + 416) = TOINT(TextBox417.Text)
+            musing(mstart1 + 416) = True
+        End If
+    End Sub
+
+    Private Sub TextBox418_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox418.LostFocus
+        If TOINT(TextBox418.Text) > 0 And TOINT(TextBox418.Text) < 256 Then
+            m(mstart1 + 417) = TOINT(TextBox418.Text)
+            musing(mstart1 + 417) = True
+        End If
+    End Sub
+
+    Private Sub TextBox419_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox419.LostFocus
+        If TOINT(TextBox419.Text) > 0 And TOINT(TextBox419.Text) < 256 Then
+            m(mstart1 + 418) = TOINT(TextBox419.Text)
+            musing(mstart1 + 418) = True
+        End If
     End Sub
 
 End Class
