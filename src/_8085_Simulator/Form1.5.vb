@@ -213,7 +213,7 @@ Partial Public Class Form1
                     j = j + 2
                 ElseIf (t = "06" Or t = "0E" Or t = "16" Or t = "1E" Or t = "26" Or t = "2E" Or t = "36" Or _
                         t = "3E" Or t = "C6" Or t = "CE" Or t = "D6" Or t = "DE" Or t = "E6" Or t = "EE" Or _
-                        t = "F6" Or t = "FE") Then
+                        t = "F6" Or t = "FE" Or t = "D3" Or t = "DB") Then
                     operand = tohex(m(j + 1))
                     list1(x).mnemonic = list1(x).mnemonic & " " & operand
                     list1(x).mcode = tohex(m(j)) & "," & tohex(m(j + 1))
