@@ -6,7 +6,7 @@ Namespace My_Database
 Public Class Form7
 
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim mmin As Long = Val("&H" & Form1.GETFROMFILE(1))
+        Dim mmin As Long = CLng("&H" & Form1.GETFROMFILE(1))
 
         Label1.Text = "Memory start: " & Hex(mmin) & vbCrLf _
             & "Memory end: " & Hex(mmin + 8192) & vbCrLf _

@@ -309,6 +309,9 @@ L0:
         DataGridView1.Refresh()
         DataGridView1.Columns(0).ReadOnly = True
         DataGridView1.Columns(3).ReadOnly = True
+        ' Mono binds an array's columns read-only; the Label and Mnemonic columns are typed into.
+        DataGridView1.Columns(1).ReadOnly = False
+        DataGridView1.Columns(2).ReadOnly = False
 
         dv(1)
         ' The command line is taken to be a quoted path. Mid drops the first and last characters,
