@@ -602,7 +602,7 @@ Partial Public Class Form1
                 FC = Not FC
             Case 4
                 result = A And v
-                FA = ((A Or v) And 8) <> 0
+                FA = True
                 FC = False
             Case 5
                 result = A Xor v
