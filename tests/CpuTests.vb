@@ -24,12 +24,10 @@ Public Class CpuTests
         Return $"S{-CInt(f.FS)} Z{-CInt(f.FZ)} A{-CInt(f.FA)} P{-CInt(f.FP)} C{-CInt(f.FC)}"
     End Function
 
-    ' Under the runner Command() holds its arguments, so Form1_Load skips mode 1 and reports them as a
-    ' bad file: Show runs inside Dismissing, and simple mode sets MODDE as Form1_Load does for mode 1.
-    Private Shared Function Shown(Optional simpleMode As Boolean = True) As Form1
-        Dim f As New Form1()
-        Dismissing(Sub() f.Show())
-        f.MODDE = simpleMode
+    ' Form1_Load skips mode 1 under the runner (see OpenSimulator): simple mode sets MODDE as it does.
+    Private Shared Function Shown() As Form1
+        Dim f As Form1 = OpenSimulator()
+        f.MODDE = True
         Return f
     End Function
 
@@ -195,7 +193,7 @@ Public Class CpuTests
     <Fact>
     Public Sub Timer2StepsTheRunAndTimer3ShowsRegisters()
         OnUi("4000,2,6000,;", Sub()
-                                  Dim f As Form1 = Shown(False)
+                                  Dim f As Form1 = OpenSimulator()
                                   Assert.Equal(10, f.Timer2.Interval)
                                   ' LXI H,4000; MVI B,03; STC; loop: INR A; DCR B; JNZ loop; HLT
                                   Poke(f, &H4000, "21 00 40 06 03 37 3C 05 C2 06 40 76")

@@ -3,13 +3,6 @@ Imports _8085_Simulator
 Public Class InstructionListTests
     Private Const Advanced As String = "4000,2,120,;"
 
-    ' Under the runner Command() holds its arguments, which Form1_Load opens as a file and reports.
-    Private Shared Function Opened() As Form1
-        Dim f As New Form1()
-        Dismissing(Sub() f.Show())
-        Return f
-    End Function
-
     Private Shared Function Rows(ByVal f As Form1) As Person()
         Return CType(f.DataGridView1.DataSource, Person())
     End Function
@@ -25,7 +18,7 @@ Public Class InstructionListTests
     <Fact>
     Public Sub TypedInstructionsAreAssembledAddressedAndLoaded()
         OnUi(Advanced, Sub()
-                           Dim f As Form1 = Opened()
+                           Dim f As Form1 = OpenSimulator()
                            Type(f, 0, 2, "MVI A 05")
                            Type(f, 1, 2, "LXI H 2050")
                            Type(f, 2, 2, "ANA H")
@@ -50,7 +43,7 @@ Public Class InstructionListTests
     <Fact>
     Public Sub JumpToALabelTakesTheLabelsAddress()
         OnUi(Advanced, Sub()
-                           Dim f As Form1 = Opened()
+                           Dim f As Form1 = OpenSimulator()
                            Type(f, 0, 2, "MVI A 05")
                            Type(f, 1, 1, "LOOP")
                            Type(f, 1, 2, "DCR A")
@@ -66,7 +59,7 @@ Public Class InstructionListTests
     <Fact>
     Public Sub InvalidInstructionIsReportedAndCleared()
         OnUi(Advanced, Sub()
-                           Dim f As Form1 = Opened()
+                           Dim f As Form1 = OpenSimulator()
                            Type(f, 0, 2, "MVI A 05")
                            Assert.Single(Dismissing(Sub() Type(f, 1, 2, "XYZ 12")))
                            ' An unknown label is refused the same way.
@@ -84,7 +77,7 @@ Public Class InstructionListTests
     <Fact>
     Public Sub GoShowsMemoryAsMnemonicsWithOperands()
         OnUi(Advanced, Sub()
-                           Dim f As Form1 = Opened()
+                           Dim f As Form1 = OpenSimulator()
                            Dim program As Long() = {&H3E, 5, &H21, &H50, &H20, &HD3, 1, &H76}
                            For i As Integer = 0 To program.Length - 1
                                f.m(&H4000 + i) = program(i)

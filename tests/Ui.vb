@@ -39,6 +39,17 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Shows a simulator. Under the runner Command() holds the runner's arguments, which Form1_Load
+    ''' takes for a file path and openfile reports, so Show runs inside Dismissing. The same makes
+    ''' Form1_Load skip mode 1.
+    ''' </summary>
+    Public Function OpenSimulator() As _8085_Simulator.Form1
+        Dim f As New _8085_Simulator.Form1()
+        Dismissing(Sub() f.Show())
+        Return f
+    End Function
+
+    ''' <summary>
     ''' Runs action and closes each modal window it opens; returns their titles and texts.
     ''' </summary>
     Public Function Dismissing(ByVal action As Action) As List(Of String)
