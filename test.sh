@@ -8,5 +8,5 @@ home=$(mktemp -d)
 cd bin
 HOME="$home" MONO_IOMAP=all xvfb-run -a mono xunit.console.exe Tests.dll -noshadow "$@" | tee "$home/out.txt"
 status=${PIPESTATUS[0]}
-awk -F'[:,]' '/Tests  Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped" }' "$home/out.txt"
+awk -F'[:,]' '/Tests  Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 + 0 " skipped" }' "$home/out.txt"
 exit "$status"
