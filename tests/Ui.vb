@@ -50,6 +50,50 @@ Public Module Ui
     End Function
 
     ''' <summary>
+    ''' Starts bin/Simulator.exe as a program of its own, with its own HOME holding settings (none when Nothing).
+    ''' </summary>
+    Public Function StartSimulator(ByVal settings As String, Optional ByVal arguments As String = "") As Process
+        Dim home As String = Path.Combine(Path.GetTempPath(), "simulator-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(home)
+        If settings IsNot Nothing Then File.WriteAllText(Path.Combine(home, "8085SETTINGS.TXT"), settings)
+        Dim info As New ProcessStartInfo("mono", "Simulator.exe " & arguments) With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        info.EnvironmentVariables("HOME") = home
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        Return Process.Start(info)
+    End Function
+
+    Public Sub EndSimulator(ByVal simulator As Process)
+        If Not simulator.HasExited Then simulator.Kill()
+        simulator.WaitForExit()
+        Directory.Delete(simulator.StartInfo.EnvironmentVariables("HOME"), True)
+    End Sub
+
+    ''' <summary>
+    ''' The windows that `xdotool search` finds with these arguments.
+    ''' </summary>
+    Public Function Windows(ByVal search As String) As String()
+        Dim info As New ProcessStartInfo("xdotool", "search " & search) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using xdotool As Process = Process.Start(info)
+            Dim output As String = xdotool.StandardOutput.ReadToEnd()
+            xdotool.WaitForExit()
+            Return output.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The first window that the search finds within 30 seconds and that is not in before, or Nothing.
+    ''' </summary>
+    Public Function WaitForWindow(ByVal search As String, Optional ByVal before As String() = Nothing) As String
+        Dim until As Date = Now.AddSeconds(30)
+        Do While Now < until
+            Thread.Sleep(250)
+            Dim found As String = Windows(search).Except(If(before, {})).FirstOrDefault()
+            If found IsNot Nothing Then Return found
+        Loop
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Runs action and closes each modal window it opens; returns their titles and texts.
     ''' </summary>
     Public Function Dismissing(ByVal action As Action) As List(Of String)
