@@ -561,8 +561,9 @@ L0:
     ''' Selects the row of the instruction list that holds the given address.
     ''' </summary>
     Public Sub SETFO(ByVal address As Long)
+        Dim text As String = tohex(address)
         For k As Integer = 0 To 12999
-            If list1(k).address = tohex(address) Then
+            If list1(k).address = text Then
                 DataGridView1.ClearSelection()
                 DataGridView1.Rows(k).Selected = True
                 Exit Sub
