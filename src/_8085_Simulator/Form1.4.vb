@@ -634,6 +634,7 @@ L0:
         Array.Clear(LABELS, 0, LABELS.Length)
         LABELSP = 0
         dv(1)
+        DataGridView1.Refresh()
         upmem(mstart1)
     End Sub
 
