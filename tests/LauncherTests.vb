@@ -91,9 +91,9 @@ Public Class LauncherTests
                            launcher.StButton4.PerformClick()
                            Dim settingsForm As Form6 = OpenForm(Of Form6)()
                            Assert.NotNull(settingsForm)
-                           Assert.Equal("4000", settingsForm.TextBox1.Text)
+                           Assert.Equal(CDec(&H4000), settingsForm.NumericUpDown2.Value)
                            Assert.Equal(120D, settingsForm.NumericUpDown1.Value)
-                           settingsForm.TextBox1.Text = "8a00"
+                           settingsForm.NumericUpDown2.Value = &H8A00
                            settingsForm.NumericUpDown1.Value = 300
                            settingsForm.Button1.PerformClick()
                            Assert.Equal("8A00,2,300,;", File.ReadAllText(SettingsPath))
