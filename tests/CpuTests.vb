@@ -59,6 +59,13 @@ Public Class CpuTests
                          Assert.Equal(&HFFL, f.SPH)
                          Assert.Equal(&HFEL, f.SPL)
                          Assert.True(f.FC)
+                         ' The pair helpers wrap: INX from FFFF gives 0000 with Z and CY, DCX from 0000 gives
+                         ' FFFF and reads M there.
+                         f.m(&HFFFF) = &H5A
+                         Assert.Equal(0L, f.INX(&HFF, &HFF, False))
+                         Assert.True(f.FZ And f.FC)
+                         Assert.Equal(&HFFFFL, f.DCX(0, 0, True))
+                         Assert.Equal(&H5AL, f.MM)
                      End Sub)
     End Sub
 

@@ -53,6 +53,10 @@ Public Class InstructionListTests
                            Assert.Equal("JMP LOOP", list(2).mnemonic)
                            Assert.Equal("4006", list(3).address)
                            Assert.Equal(New Long() {&H3D, &HC3, 2, &H40}, Bytes(f, &H4002, 4))
+                           ' A longer instruction above the label moves it, and the label with it.
+                           Type(f, 0, 2, "LXI H 2050")
+                           Type(f, 3, 2, "JMP LOOP")
+                           Assert.Equal("C3,03,40", list(3).mcode)
                        End Sub)
     End Sub
 

@@ -74,9 +74,11 @@ ABORT:
             MsgBox("File could not be created or written to." + vbCrLf _
                + "Please verify that the filename is correct, and that you have write permissions for the desired directory." + vbCrLf _
                + vbCrLf + "Exception: " + ex.Message)
+
+            ' The simulator is not started when the mode could not be saved.
+            Exit Sub
         End Try
 
-        ' Reached whether or not the file was written.
         Process.Start(Application.StartupPath() & "\Simulator.exe")
 
     End Sub

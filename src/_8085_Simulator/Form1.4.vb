@@ -499,24 +499,26 @@ L0:
                 exexcute(TOINT(Strings.Right(Main2.Text, 4)))
                 Main2.Text = "#"
                 Main1.Text = "Go Execute"
-            ElseIf Strings.Left(Main2.Text, 3) = "#M " Then
+            ElseIf Strings.Left(Main2.Text, 3) = "#M " And TOINT(Mid(Main2.Text, 4, 4)) <> -1 And TOINT(Mid(Main2.Text, 9, 4)) <> -1 And TOINT(Strings.Right(Main2.Text, 4)) <> -1 Then
                 ' The expected format is "#M SSSS EEEE DDDD". The range from SSSS to EEEE, both
-                ' included, is copied to DDDD in ascending order.
+                ' included, is copied to DDDD in ascending order, from the bytes as they were
+                ' before the move, so a destination inside the range gets the range unchanged.
                 mstart = TOINT(Mid(Main2.Text, 4, 4))
                 mstart1 = TOINT(Mid(Main2.Text, 9, 4))
                 mend1 = TOINT(Strings.Right(Main2.Text, 4))
                 Main1.Text = "Move Block"
                 mend = mend1
+                Dim source() As Long = m.Clone()
                 For add = mstart To mstart1
                     Main2.Text = "ADDRESS-" + tohex(mend)
-                    m(mend) = m(add)
+                    m(mend) = source(add)
                     musing(mend) = True
                     mend += 1
                 Next
                 Main2.Text = "#"
                 Main1.Text = "Micro 85 EB"
                 upmem(mend1)
-            ElseIf Strings.Left(Main2.Text, 3) = "#F " Then
+            ElseIf Strings.Left(Main2.Text, 3) = "#F " And TOINT(Mid(Main2.Text, 4, 4)) <> -1 And TOINT(Mid(Main2.Text, 9, 4)) <> -1 And TOINT(Strings.Right(Main2.Text, 2)) <> -1 Then
                 ' The expected format is "#F SSSS EEEE DD". Every address from SSSS to EEEE, both
                 ' included, is set to DD.
                 mstart = TOINT(Mid(Main2.Text, 4, 4))

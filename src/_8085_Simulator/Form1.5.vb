@@ -101,7 +101,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Each row's address is the previous row's address plus the previous row's byte count, e.g.
     ''' 2000 + 3 for "21,50,20" gives 2003. Every row after an edit is rewritten, because the edited
-    ''' row's length may change.
+    ''' row's length may change, and so are the addresses of the labels entered on those rows.
     ''' </summary>
     Public Sub CORRECTADDRESS()
         Dim CH As Short
@@ -112,6 +112,10 @@ Partial Public Class Form1
         While (CH < 12999)
 
             ADR = ADR + CORRECTA(list1(CH - 1).mcode)
+            ' A label entered on this row moves with the row.
+            For C As Short = 0 To LABELSP
+                If LABELS(0, C) = list1(CH).address And LABELS(1, C) = list1(CH).Labels Then LABELS(0, C) = tohex(ADR)
+            Next
             list1(CH).address = tohex(ADR)
             CH = CH + 1
 
@@ -245,7 +249,7 @@ Partial Public Class Form1
         ' Joins the two bytes into one 16-bit pair, e.g. 20h and 00h give 2000h, then 1FFFh.
         valuex = tohex(Q) & tohex(W)
         DCX = TOINT(valuex)
-        DCX = DCX - 1
+        DCX = (DCX - 1) And &HFFFF
 
         ' With MODE set, MM holds the byte at the new address for M operands.
         If MODE = True Then MM = m(DCX)
@@ -258,11 +262,12 @@ Partial Public Class Form1
         valuex = tohex(Q) & tohex(W)
         INX = TOINT(valuex)
         INX = INX + 1
-        If INX > 65536 Then
+        If INX > 65535 Then
             FC = True
         Else
             FC = False
         End If
+        INX = INX And &HFFFF
         If INX = 0 Then
             FZ = True 'return to zero after incrementing to FFFF (the max value of 2 byte
         Else
@@ -352,9 +357,8 @@ Partial Public Class Form1
                 v = GETPAIR(op \ 16)
                 SETPAIR(op \ 16, INX(v \ 256, v Mod 256, op = &H23) And &HFFFF)
             Case &HB, &H1B, &H2B, &H3B
-                ' DCX would read m(-1) for MM when HL wraps from 0000h, so MODE stays off then.
                 v = GETPAIR(op \ 16)
-                SETPAIR(op \ 16, DCX(v \ 256, v Mod 256, (op = &H2B) And (v <> 0)) And &HFFFF)
+                SETPAIR(op \ 16, DCX(v \ 256, v Mod 256, op = &H2B) And &HFFFF)
             Case &H9, &H19, &H29, &H39
                 v = GETPAIR(2) + GETPAIR(op \ 16)
                 FC = v > &HFFFF
