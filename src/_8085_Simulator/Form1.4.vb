@@ -60,7 +60,6 @@ Partial Public Class Form1
         reader = System.IO.File.OpenText(filePath)
         content = reader.ReadToEnd()
         reader.Close()
-        Button5_Click(filePath, emptyArgs)
         count = 0
         For Each ch In content
             If ch = "," Then
@@ -77,6 +76,7 @@ Partial Public Class Form1
             MsgBox("The file you are trying to open is not in the correct format or not exit")
             Exit Sub
         End If
+        Button5_Click(filePath, emptyArgs)
         VScrollBar1.Minimum = Val(parts(0))
         VScrollBar1.Maximum = Val(parts(1))
         NumericUpDown1.Value = Val(parts(2))
