@@ -355,10 +355,10 @@ Partial Public Class Form1
                 SETPAIR(op \ 16, adr)
             Case &H3, &H13, &H23, &H33
                 v = GETPAIR(op \ 16)
-                SETPAIR(op \ 16, INX(v \ 256, v Mod 256, op = &H23) And &HFFFF)
+                SETPAIR(op \ 16, INX(v \ 256, v Mod 256, op = &H23))
             Case &HB, &H1B, &H2B, &H3B
                 v = GETPAIR(op \ 16)
-                SETPAIR(op \ 16, DCX(v \ 256, v Mod 256, op = &H2B) And &HFFFF)
+                SETPAIR(op \ 16, DCX(v \ 256, v Mod 256, op = &H2B))
             Case &H9, &H19, &H29, &H39
                 v = GETPAIR(2) + GETPAIR(op \ 16)
                 FC = v > &HFFFF
