@@ -24,7 +24,7 @@ Public Class Form1
         Dim reader As StreamReader
         Dim c As Char
         Dim fieldIndex As Short
-        Dim files() As String = {"", "", "", "", "", ""}
+        Dim fields() As String = {"", "", "", "", "", ""}
 
         FILEPATH = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "8085SETTINGS.TXT"
 
@@ -41,10 +41,10 @@ Public Class Form1
                 ' Anything after the first semicolon, such as a trailing newline, is ignored.
                 Exit For
             Else
-                files(fieldIndex) = files(fieldIndex) & c
+                fields(fieldIndex) = fields(fieldIndex) & c
             End If
         Next c
-        Return files(index - 1)
+        Return fields(index - 1)
         Exit Function
 ABORT:
         MsgBox("FAILD TO LOAD INITIAL SETTINGS PROGRAME IS ABORTING")
@@ -53,9 +53,7 @@ ABORT:
 
     Private Sub StButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton2.Click
         Dim FILEPATH As String
-        Dim files() As String = {"", "", "", "", "", ""}
-        Dim i As Char
-        Dim Write As String
+        Dim record As String
         Dim os As StreamWriter
 
         FILEPATH = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "8085SETTINGS.TXT"
@@ -64,10 +62,10 @@ ABORT:
         ' Both reads must happen before CreateText empties the file. Fields 1 and 3 are kept,
         ' field 2 becomes the mode, and later fields are dropped: "a,2,b,;" is written back as
         ' "a,1,b,;".
-        Write = GETFROMFILE(1) & "," & "1" & "," & GETFROMFILE(3) & "," & ";"
+        record = GETFROMFILE(1) & "," & "1" & "," & GETFROMFILE(3) & "," & ";"
         Try
             os = File.CreateText(FILEPATH)
-            os.Write(Write)
+            os.Write(record)
             os.Flush()
             os.Close()
         Catch ex As Exception
@@ -105,19 +103,17 @@ ABORT:
     Private Sub StButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StButton3.Click
 
         Dim FILEPATH As String
-        Dim files() As String = {"", "", "", "", "", ""}
-        Dim i As Char
-        Dim Write As String
+        Dim record As String
         Dim os As StreamWriter
 
         FILEPATH = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "8085SETTINGS.TXT"
 
 
         ' Same record as the Simple button, with mode "2".
-        Write = GETFROMFILE(1) & "," & "2" & "," & GETFROMFILE(3) & "," & ";"
+        record = GETFROMFILE(1) & "," & "2" & "," & GETFROMFILE(3) & "," & ";"
         Try
             os = File.CreateText(FILEPATH)
-            os.Write(Write)
+            os.Write(record)
             os.Flush()
             os.Close()
         Catch ex As Exception

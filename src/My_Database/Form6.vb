@@ -14,11 +14,11 @@ Public Class Form6
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Write As String
+        Dim record As String
 
-        Write = Hex(NumericUpDown2.Value) & "," & Form1.GETFROMFILE(2) & "," & NumericUpDown1.Value & "," & ";"
+        record = Hex(NumericUpDown2.Value) & "," & Form1.GETFROMFILE(2) & "," & NumericUpDown1.Value & "," & ";"
         Try
-            File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "8085SETTINGS.TXT", Write)
+            File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "8085SETTINGS.TXT", record)
             Me.Close()
         Catch ex As Exception
             MsgBox("File could not be created or written to." + vbCrLf + vbCrLf + "Exception: " + ex.Message)
