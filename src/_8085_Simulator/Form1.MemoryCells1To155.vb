@@ -5,8 +5,8 @@ Partial Public Class Form1
 
     Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
         If (TOINT(TextBox1.Text) > 0 And TOINT(TextBox1.Text) < 256) Then
-            m(CInt(mstart1 + 0)) = TOINT(TextBox1.Text)
-            musing(CInt(mstart1 + 0)) = True
+            m(CInt(mstart1)) = TOINT(TextBox1.Text)
+            musing(CInt(mstart1)) = True
         End If
     End Sub
 
