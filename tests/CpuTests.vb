@@ -12,7 +12,7 @@ Public Class CpuTests
 
     Private Shared Sub Run(f As Form1, code As String)
         Poke(f, &H4000, code)
-        f.exexcute(&H4000)
+        f.execute(&H4000)
     End Sub
 
     ' A B C D E H L, two hex digits each.
@@ -24,10 +24,10 @@ Public Class CpuTests
         Return $"S{-CInt(f.FS)} Z{-CInt(f.FZ)} A{-CInt(f.FA)} P{-CInt(f.FP)} C{-CInt(f.FC)}"
     End Function
 
-    ' Form1_Load skips mode 1 under the runner (see OpenSimulator): simple mode sets MODDE as it does.
+    ' Form1_Load skips mode 1 under the runner (see OpenSimulator): simple mode sets SIMPLEMODE as it does.
     Private Shared Function Shown() As Form1
         Dim f As Form1 = OpenSimulator()
-        f.MODDE = True
+        f.SIMPLEMODE = True
         Return f
     End Function
 
@@ -204,7 +204,7 @@ Public Class CpuTests
                                   Assert.Equal(10, f.Timer2.Interval)
                                   ' LXI H,4000; MVI B,03; STC; loop: INR A; DCR B; JNZ loop; HLT
                                   Poke(f, &H4000, "21 00 40 06 03 37 3C 05 C2 06 40 76")
-                                  f.exexcute(&H4000)
+                                  f.execute(&H4000)
                                   Assert.True(f.Timer2.Enabled)
                                   Dim limit As Date = Now.AddSeconds(10)
                                   Do While f.Timer2.Enabled And Now < limit

@@ -4,9 +4,6 @@ Partial Public Class Form1
 
     Public LABELS(1, 12999) As String
     Public LABELSP As Long
-    '******************************************
-    '******************************************
-    'flags
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal args As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         If args.RowIndex > -1 And args.ColumnIndex > -1 Then
@@ -21,7 +18,7 @@ Partial Public Class Form1
                 End If
             End If
             If (args.ColumnIndex = 0 And args.RowIndex = 0) Then
-                If (list1(0).address < VScrollBar1.Maximum And list1(0).address < VScrollBar1.Minimum) Then dv(1) Else list1(0).address = "0"
+                If (list1(0).address < VScrollBar1.Maximum And list1(0).address < VScrollBar1.Minimum) Then disassemble(1) Else list1(0).address = "0"
             ElseIf (args.ColumnIndex = 1) Then
                 ' Labels are appended, never replaced. GETLABELCODE and GETLABEL return the first
                 ' match, so a repeated name keeps its first address.
@@ -32,56 +29,55 @@ Partial Public Class Form1
             ElseIf (args.ColumnIndex = 2) Then
 
                 ' Operands are read from fixed positions at the end of the text, e.g. "LXI H 2050"
-                ' (length 10) gives le = 7, T2 = "20", T1 = "50" and opcode text "LXI H".
-                Dim le As Short
-                le = Len(list1(args.RowIndex).mnemonic)
-                le = le - 3 ' simulate less 3 chars
-                If (le < 1) Then le = 1
-                Dim T1, T2 As Short
-                T1 = TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2))
-                T2 = TOINT(Mid(list1(args.RowIndex).mnemonic, le, 2)) '4 char before the 2 hex number
+                ' (length 10) gives highat = 7, high = "20", low = "50" and opcode text "LXI H".
+                Dim highat As Short
+                highat = Len(list1(args.RowIndex).mnemonic)
+                highat = highat - 3 ' simulate less 3 chars
+                If (highat < 1) Then highat = 1
+                Dim low, high As Short
+                low = TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2))
+                high = TOINT(Mid(list1(args.RowIndex).mnemonic, highat, 2)) '4 char before the 2 hex number
 
                 ' The three-byte form is tried first. A two-byte or bare mnemonic only gets its
                 ' own branch when this test fails.
-                If (T1 >= 0 And T1 < 256 And T2 >= 0 And T2 < 256) And le >= 4 Then
+                If (low >= 0 And low < 256 And high >= 0 And high < 256) And highat >= 4 Then
 
-                    If (TOINT(mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le - 2))) > 0 And TOINT(mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le - 2))) < 256) Then
+                    If (TOINT(machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat - 2))) > 0 And TOINT(machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat - 2))) < 256) Then
                         ' Bytes are stored comma-separated with the low operand byte first, e.g.
-                        ' "21,50,20". CORRECTA counts those commas to get the length.
-                        list1(args.RowIndex).mcode = mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le - 2)) & "," & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2) & "," & Mid(list1(args.RowIndex).mnemonic, le, 2)
-                        list1(args.RowIndex).mnemonic = Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le - 2) & " " & GETLABEL(Mid(list1(args.RowIndex).mnemonic, le, 2) & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2))
+                        ' "21,50,20". CODELENGTH counts those commas to get the length.
+                        list1(args.RowIndex).mcode = machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat - 2)) & "," & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2) & "," & Mid(list1(args.RowIndex).mnemonic, highat, 2)
+                        list1(args.RowIndex).mnemonic = Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat - 2) & " " & GETLABEL(Mid(list1(args.RowIndex).mnemonic, highat, 2) & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2))
                     Else
                         MsgBox("The instruction you enterd is invalid", vbOKOnly)
                         list1(args.RowIndex).mnemonic = ""
                     End If
-                ElseIf (TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)) >= 0 And TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)) < 256) And le >= 2 Then
+                ElseIf (TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)) >= 0 And TOINT(Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)) < 256) And highat >= 2 Then
 
-                    If (TOINT(mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le))) > 0 And TOINT(mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le))) < 256) Then
-                        list1(args.RowIndex).mcode = mech(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, le)) & "," & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)
+                    If (TOINT(machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat))) > 0 And TOINT(machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat))) < 256) Then
+                        list1(args.RowIndex).mcode = machinecode(Microsoft.VisualBasic.Left(list1(args.RowIndex).mnemonic, highat)) & "," & Microsoft.VisualBasic.Right(list1(args.RowIndex).mnemonic, 2)
                     Else
                         MsgBox("The instruction you enterd is invalid", vbOKOnly)
                         list1(args.RowIndex).mnemonic = ""
                     End If
-                ElseIf (TOINT(mech(list1(args.RowIndex).mnemonic)) > 0) And (TOINT(mech(list1(args.RowIndex).mnemonic)) < 256) Then
-                    list1(args.RowIndex).mcode = mech(list1(args.RowIndex).mnemonic)
+                ElseIf (TOINT(machinecode(list1(args.RowIndex).mnemonic)) > 0) And (TOINT(machinecode(list1(args.RowIndex).mnemonic)) < 256) Then
+                    list1(args.RowIndex).mcode = machinecode(list1(args.RowIndex).mnemonic)
 
-                ElseIf (TOINT(mech(filterinstruction(list1(args.RowIndex).mnemonic))) > 0) And (TOINT(mech(filterinstruction(list1(args.RowIndex).mnemonic))) < 256) Then
-                    Dim value, Buffer As String
-                    value = ""
-                    Buffer = list1(args.RowIndex).mnemonic
+                ElseIf (TOINT(machinecode(filterinstruction(list1(args.RowIndex).mnemonic))) > 0) And (TOINT(machinecode(filterinstruction(list1(args.RowIndex).mnemonic))) < 256) Then
+                    Dim labelname As String
+                    labelname = ""
                     ' Keeps the last space-separated word of the line as the label name.
-                    For Each Character As Char In Buffer
-                        If (Character = CChar(" ")) Then
-                            value = ""
+                    For Each Character As Char In list1(args.RowIndex).mnemonic
+                        If (Character = " "c) Then
+                            labelname = ""
                         Else
-                            value &= Character
+                            labelname &= Character
                         End If
                     Next
 
-                    If (GETLABELCODE(value) <> "IV") Then
+                    If (GETLABELCODE(labelname) <> "IV") Then
                         ' The label's address is split into the low byte, then the high byte, the
                         ' same order as a literal operand.
-                        list1(args.RowIndex).mcode = mech(filterinstruction(list1(args.RowIndex).mnemonic)) & "," & Microsoft.VisualBasic.Right(GETLABELCODE(value), 2) & "," & Microsoft.VisualBasic.Left(GETLABELCODE(value), 2)
+                        list1(args.RowIndex).mcode = machinecode(filterinstruction(list1(args.RowIndex).mnemonic)) & "," & Microsoft.VisualBasic.Right(GETLABELCODE(labelname), 2) & "," & Microsoft.VisualBasic.Left(GETLABELCODE(labelname), 2)
                     Else
                         MsgBox("The instruction you enterd is invalid", vbOKOnly)
                         list1(args.RowIndex).mnemonic = ""
@@ -104,20 +100,20 @@ Partial Public Class Form1
     ''' row's length may change, and so are the addresses of the labels entered on those rows.
     ''' </summary>
     Public Sub CORRECTADDRESS()
-        Dim CH As Short
+        Dim row As Short
 
-        Dim ADR As Long
-        ADR = TOINT(list1(0).address)
-        CH = 1
-        While (CH < 12999)
+        Dim address As Long
+        address = TOINT(list1(0).address)
+        row = 1
+        While (row < 12999)
 
-            ADR = ADR + CORRECTA(list1(CH - 1).mcode)
+            address = address + CODELENGTH(list1(row - 1).mcode)
             ' A label entered on this row moves with the row.
-            For C As Short = 0 To LABELSP
-                If LABELS(0, C) = list1(CH).address And LABELS(1, C) = list1(CH).Labels Then LABELS(0, C) = tohex(ADR)
+            For k As Short = 0 To LABELSP
+                If LABELS(0, k) = list1(row).address And LABELS(1, k) = list1(row).Labels Then LABELS(0, k) = tohex(address)
             Next
-            list1(CH).address = tohex(ADR)
-            CH = CH + 1
+            list1(row).address = tohex(address)
+            row = row + 1
 
         End While
 
@@ -125,29 +121,29 @@ Partial Public Class Form1
     ''' <summary>
     ''' The byte count is the number of commas plus one, so an empty mcode still counts as one byte.
     ''' </summary>
-    Public Function CORRECTA(ByVal ADC As String) As Short
+    Public Function CODELENGTH(ByVal mcode As String) As Short
 
-        Dim char1 As Char
-        CORRECTA = 0
-        For Each char1 In ADC
+        Dim ch As Char
+        CODELENGTH = 0
+        For Each ch In mcode
 
-            If (char1 = CChar(",")) Then
-                CORRECTA = CORRECTA + 1
+            If (ch = ","c) Then
+                CODELENGTH = CODELENGTH + 1
             End If
 
         Next
 
-        CORRECTA = CORRECTA + 1
+        CODELENGTH = CODELENGTH + 1
     End Function
     ''' <summary>
     ''' The search runs up to LABELSP inclusive, which is the next free slot. "IV" marks a name with
     ''' no label.
     ''' </summary>
-    Public Function GETLABELCODE(ByVal ASS As String) As String
-        Dim C As Short
-        For C = 0 To LABELSP
-            If (LABELS(1, C) = ASS) Then
-                Return LABELS(0, C)
+    Public Function GETLABELCODE(ByVal name As String) As String
+        Dim k As Short
+        For k = 0 To LABELSP
+            If (LABELS(1, k) = name) Then
+                Return LABELS(0, k)
             End If
         Next
         Return "IV"
@@ -155,35 +151,35 @@ Partial Public Class Form1
     ''' <summary>
     ''' An unknown address comes back unchanged, so the raw hex operand stays in the grid.
     ''' </summary>
-    Public Function GETLABEL(ByVal ASS As String) As String
-        Dim C As Short
-        For C = 0 To LABELSP
-            If (LABELS(0, C) = ASS) Then
-                Return LABELS(1, C)
+    Public Function GETLABEL(ByVal address As String) As String
+        Dim k As Short
+        For k = 0 To LABELSP
+            If (LABELS(0, k) = address) Then
+                Return LABELS(1, k)
             End If
         Next
-        Return ASS
+        Return address
     End Function
     ''' <summary>
     ''' Scans all 256 opcodes through mne. A miss returns "00", so callers test &gt; 0 and opcode 00
     ''' is treated as not found.
     ''' </summary>
-    Public Function mech(ByVal qw As String) As String
-        Dim x As Long = 0
+    Public Function machinecode(ByVal mnemonic As String) As String
+        Dim code As Long = 0
         Do
-            If (mne(tohex(x)) = qw) Then
-                Return tohex(x)
+            If (mne(tohex(code)) = mnemonic) Then
+                Return tohex(code)
             End If
 
-            x = x + 1
-        Loop Until x > 255
+            code = code + 1
+        Loop Until code > 255
         Return "00"
     End Function
     ''' <summary>
     ''' Disassembles memory from the address in row 0, one instruction per row. It stops early once
     ''' j passes the scrollbar maximum.
     ''' </summary>
-    Private Sub dv(ByVal utype As Short)
+    Private Sub disassemble(ByVal utype As Short)
         Dim j, x As Long
         Dim t, operand As String
         x = 0
@@ -244,23 +240,23 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Function DCX(ByVal Q As Long, ByVal W As Long, ByVal MODE As Boolean) As Long
-        Dim valuex As String
+    Public Function DCX(ByVal high As Long, ByVal low As Long, ByVal loadm As Boolean) As Long
+        Dim pair As String
         ' Joins the two bytes into one 16-bit pair, e.g. 20h and 00h give 2000h, then 1FFFh.
-        valuex = tohex(Q) & tohex(W)
-        DCX = TOINT(valuex)
+        pair = tohex(high) & tohex(low)
+        DCX = TOINT(pair)
         DCX = (DCX - 1) And &HFFFF
 
-        ' With MODE set, MM holds the byte at the new address for M operands.
-        If MODE = True Then MM = m(DCX)
+        ' With loadm set, MM holds the byte at the new address for M operands.
+        If loadm = True Then MM = m(DCX)
 
     End Function
 
-    Public Function INX(ByVal Q As Long, ByVal W As Long, ByVal MODE As Boolean) As Long
+    Public Function INX(ByVal high As Long, ByVal low As Long, ByVal loadm As Boolean) As Long
         Dim ones As Long
-        Dim valuex As String
-        valuex = tohex(Q) & tohex(W)
-        INX = TOINT(valuex)
+        Dim pair As String
+        pair = tohex(high) & tohex(low)
+        INX = TOINT(pair)
         INX = INX + 1
         If INX > 65535 Then
             FC = True
@@ -273,21 +269,21 @@ Partial Public Class Form1
         Else
             FZ = False
         End If
-        If Len(tohex(W)) > 2 Then
+        If Len(tohex(low)) > 2 Then
             FA = True
         Else
             FA = False
         End If
-        ' Each hex digit of valuex, the pair before the increment, becomes a digit string through
-        ' tobcd. FS reads the first character, and FP counts the '1' characters.
-        valuex = tobcd(Mid(valuex, 1, 1)) & tobcd(Mid(valuex, 2, 1)) & tobcd(Mid(valuex, 3, 1)) & tobcd(Mid(valuex, 4, 1))
-        If Microsoft.VisualBasic.Left(valuex, 1) = 1 Then
+        ' Each hex digit of the pair before the increment becomes a digit string through tobcd.
+        ' FS reads the first character, and FP counts the '1' characters.
+        pair = tobcd(Mid(pair, 1, 1)) & tobcd(Mid(pair, 2, 1)) & tobcd(Mid(pair, 3, 1)) & tobcd(Mid(pair, 4, 1))
+        If Microsoft.VisualBasic.Left(pair, 1) = 1 Then
             FS = True
         Else
             FS = False
         End If
-        For Each character As Char In valuex
-            If (character = CChar("1")) Then
+        For Each character As Char In pair
+            If (character = "1"c) Then
                 ones = ones + 1
             End If
         Next
@@ -297,7 +293,7 @@ Partial Public Class Form1
             FP = False
         End If
 
-        If MODE = True Then MM = m(INX)
+        If loadm = True Then MM = m(INX)
 
     End Function
 

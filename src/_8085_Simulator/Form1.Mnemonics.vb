@@ -8,768 +8,768 @@ Partial Public Class Form1
     ''' and returns "NOP". Nothing and "" also match nothing and return "NOP", because VB compares
     ''' Nothing as an empty string.
     ''' </summary>
-    Public Function mne(ByVal a As String) As String
+    Public Function mne(ByVal opcode As String) As String
         ' Every unlisted code keeps this default, so a caller cannot tell "00" from an unknown
         ' byte. The codes with no entry are 08, 10, 18, 28, 38, CB, D9, DD, ED and FD.
         Dim mnemonic As String = "NOP"
         ' Each test is a separate If rather than ElseIf, so every call checks all keys. No key
         ' appears twice, so at most one assignment runs and the order of the blocks does not
         ' matter. A duplicated key would let the later block win.
-        If (a = "00") Then
+        If (opcode = "00") Then
             mnemonic = "NOP"
         End If
         ' Register-pair forms step by 10 hex through B, D, H, SP: LXI sits at 01, 11, 21 and 31.
         ' INX, DAD and DCX follow the same step.
-        If (a = "01") Then
+        If (opcode = "01") Then
             mnemonic = "LXI B"
         End If
-        If (a = "02") Then
+        If (opcode = "02") Then
             mnemonic = "STAX B"
         End If
-        If (a = "03") Then
+        If (opcode = "03") Then
             mnemonic = "INX B"
         End If
-        If (a = "04") Then
+        If (opcode = "04") Then
             ' INR, DCR and MVI repeat every 8 codes through B, C, D, E, H, L, M, A. For example 2C
             ' = 04 + 5*8 hex selects L.
             mnemonic = "INR B"
         End If
-        If (a = "05") Then
+        If (opcode = "05") Then
             mnemonic = "DCR B"
         End If
-        If (a = "06") Then
+        If (opcode = "06") Then
             ' The returned text never includes operand bytes. "06" gives "MVI B" with no data
             ' value, and "C3" gives "JMP" with no address, so the caller must append any operand
             ' it wants shown.
             mnemonic = "MVI B"
         End If
-        If (a = "07") Then
+        If (opcode = "07") Then
             mnemonic = "RLC"
         End If
-        If (a = "09") Then
+        If (opcode = "09") Then
             mnemonic = "DAD B"
         End If
-        If (a = "0A") Then
+        If (opcode = "0A") Then
             mnemonic = "LDAX B"
         End If
-        If (a = "0B") Then
+        If (opcode = "0B") Then
             mnemonic = "DCX B"
         End If
-        If (a = "0C") Then
+        If (opcode = "0C") Then
             mnemonic = "INR C"
         End If
-        If (a = "0D") Then
+        If (opcode = "0D") Then
             mnemonic = "DCR C"
         End If
-        If (a = "0E") Then
+        If (opcode = "0E") Then
             mnemonic = "MVI C"
         End If
-        If (a = "0F") Then
+        If (opcode = "0F") Then
             mnemonic = "RRC"
         End If
-        If (a = "11") Then
+        If (opcode = "11") Then
             mnemonic = "LXI D"
         End If
-        If (a = "12") Then
+        If (opcode = "12") Then
             mnemonic = "STAX D"
         End If
-        If (a = "13") Then
+        If (opcode = "13") Then
             mnemonic = "INX D"
         End If
-        If (a = "14") Then
+        If (opcode = "14") Then
             mnemonic = "INR D"
         End If
-        If (a = "15") Then
+        If (opcode = "15") Then
             mnemonic = "DCR D"
         End If
-        If (a = "16") Then
+        If (opcode = "16") Then
             mnemonic = "MVI D"
         End If
-        If (a = "17") Then
+        If (opcode = "17") Then
             mnemonic = "RAL"
         End If
-        If (a = "19") Then
+        If (opcode = "19") Then
             mnemonic = "DAD D"
         End If
-        If (a = "1A") Then
+        If (opcode = "1A") Then
             mnemonic = "LDAX D"
         End If
-        If (a = "1B") Then
+        If (opcode = "1B") Then
             mnemonic = "DCX D"
         End If
-        If (a = "1C") Then
+        If (opcode = "1C") Then
             mnemonic = "INR E"
         End If
-        If (a = "1D") Then
+        If (opcode = "1D") Then
             mnemonic = "DCR E"
         End If
-        If (a = "1E") Then
+        If (opcode = "1E") Then
             mnemonic = "MVI E"
         End If
-        If (a = "1F") Then
+        If (opcode = "1F") Then
             mnemonic = "RAR"
         End If
-        If (a = "20") Then
+        If (opcode = "20") Then
             mnemonic = "RIM"
         End If
-        If (a = "21") Then
+        If (opcode = "21") Then
             mnemonic = "LXI H"
         End If
-        If (a = "22") Then
+        If (opcode = "22") Then
             mnemonic = "SHLD"
         End If
-        If (a = "23") Then
+        If (opcode = "23") Then
             mnemonic = "INX H"
         End If
-        If (a = "24") Then
+        If (opcode = "24") Then
             mnemonic = "INR H"
         End If
-        If (a = "25") Then
+        If (opcode = "25") Then
             mnemonic = "DCR H"
         End If
-        If (a = "26") Then
+        If (opcode = "26") Then
             mnemonic = "MVI H"
         End If
-        If (a = "27") Then
+        If (opcode = "27") Then
             mnemonic = "DAA"
         End If
-        If (a = "29") Then
+        If (opcode = "29") Then
             mnemonic = "DAD H"
         End If
-        If (a = "2A") Then
+        If (opcode = "2A") Then
             mnemonic = "LHLD"
         End If
-        If (a = "2B") Then
+        If (opcode = "2B") Then
             mnemonic = "DCX H"
         End If
-        If (a = "2C") Then
+        If (opcode = "2C") Then
             mnemonic = "INR L"
         End If
-        If (a = "2D") Then
+        If (opcode = "2D") Then
             mnemonic = "DCR L"
         End If
-        If (a = "2E") Then
+        If (opcode = "2E") Then
             mnemonic = "MVI L"
         End If
-        If (a = "2F") Then
+        If (opcode = "2F") Then
             mnemonic = "CMA"
         End If
-        If (a = "30") Then
+        If (opcode = "30") Then
             mnemonic = "SIM"
         End If
-        If (a = "31") Then
+        If (opcode = "31") Then
             mnemonic = "LXI SP"
         End If
-        If (a = "32") Then
+        If (opcode = "32") Then
             mnemonic = "STA"
         End If
-        If (a = "33") Then
+        If (opcode = "33") Then
             mnemonic = "INX SP"
         End If
-        If (a = "34") Then
+        If (opcode = "34") Then
             mnemonic = "INR M"
         End If
-        If (a = "35") Then
+        If (opcode = "35") Then
             mnemonic = "DCR M"
         End If
-        If (a = "36") Then
+        If (opcode = "36") Then
             mnemonic = "MVI M"
         End If
-        If (a = "37") Then
+        If (opcode = "37") Then
             mnemonic = "STC"
         End If
-        If (a = "39") Then
+        If (opcode = "39") Then
             mnemonic = "DAD SP"
         End If
-        If (a = "3A") Then
+        If (opcode = "3A") Then
             mnemonic = "LDA"
         End If
-        If (a = "3B") Then
+        If (opcode = "3B") Then
             mnemonic = "DCX SP"
         End If
-        If (a = "3C") Then
+        If (opcode = "3C") Then
             mnemonic = "INR A"
         End If
-        If (a = "3D") Then
+        If (opcode = "3D") Then
             mnemonic = "DCR A"
         End If
-        If (a = "3E") Then
+        If (opcode = "3E") Then
             mnemonic = "MVI A"
         End If
-        If (a = "3F") Then
+        If (opcode = "3F") Then
             mnemonic = "CMC"
         End If
         ' The MOV block follows 40 + 8*destination + source in hex, numbering B=0, C=1, D=2, E=3,
         ' H=4, L=5, M=6, A=7. For example 4A = 40 + 8*1 + 2 gives MOV C,D.
-        If (a = "40") Then
+        If (opcode = "40") Then
             mnemonic = "MOV B,B"
         End If
-        If (a = "41") Then
+        If (opcode = "41") Then
             mnemonic = "MOV B,C"
         End If
-        If (a = "42") Then
+        If (opcode = "42") Then
             mnemonic = "MOV B,D"
         End If
-        If (a = "43") Then
+        If (opcode = "43") Then
             mnemonic = "MOV B,E"
         End If
-        If (a = "44") Then
+        If (opcode = "44") Then
             mnemonic = "MOV B,H"
         End If
-        If (a = "45") Then
+        If (opcode = "45") Then
             mnemonic = "MOV B,L"
         End If
-        If (a = "46") Then
+        If (opcode = "46") Then
             mnemonic = "MOV B,M"
         End If
-        If (a = "47") Then
+        If (opcode = "47") Then
             mnemonic = "MOV B,A"
         End If
-        If (a = "48") Then
+        If (opcode = "48") Then
             mnemonic = "MOV C,B"
         End If
-        If (a = "49") Then
+        If (opcode = "49") Then
             mnemonic = "MOV C,C"
         End If
-        If (a = "4A") Then
+        If (opcode = "4A") Then
             mnemonic = "MOV C,D"
         End If
-        If (a = "4B") Then
+        If (opcode = "4B") Then
             mnemonic = "MOV C,E"
         End If
-        If (a = "4C") Then
+        If (opcode = "4C") Then
             mnemonic = "MOV C,H"
         End If
-        If (a = "4D") Then
+        If (opcode = "4D") Then
             mnemonic = "MOV C,L"
         End If
-        If (a = "4E") Then
+        If (opcode = "4E") Then
             mnemonic = "MOV C,M"
         End If
-        If (a = "4F") Then
+        If (opcode = "4F") Then
             mnemonic = "MOV C,A"
         End If
-        If (a = "50") Then
+        If (opcode = "50") Then
             mnemonic = "MOV D,B"
         End If
-        If (a = "51") Then
+        If (opcode = "51") Then
             mnemonic = "MOV D,C"
         End If
-        If (a = "52") Then
+        If (opcode = "52") Then
             mnemonic = "MOV D,D"
         End If
-        If (a = "53") Then
+        If (opcode = "53") Then
             mnemonic = "MOV D,E"
         End If
-        If (a = "54") Then
+        If (opcode = "54") Then
             mnemonic = "MOV D,H"
         End If
-        If (a = "55") Then
+        If (opcode = "55") Then
             mnemonic = "MOV D,L"
         End If
-        If (a = "56") Then
+        If (opcode = "56") Then
             mnemonic = "MOV D,M"
         End If
-        If (a = "57") Then
+        If (opcode = "57") Then
             mnemonic = "MOV D,A"
         End If
-        If (a = "58") Then
+        If (opcode = "58") Then
             mnemonic = "MOV E,B"
         End If
-        If (a = "59") Then
+        If (opcode = "59") Then
             mnemonic = "MOV E,C"
         End If
-        If (a = "5A") Then
+        If (opcode = "5A") Then
             mnemonic = "MOV E,D"
         End If
-        If (a = "5B") Then
+        If (opcode = "5B") Then
             mnemonic = "MOV E,E"
         End If
-        If (a = "5C") Then
+        If (opcode = "5C") Then
             mnemonic = "MOV E,H"
         End If
-        If (a = "5D") Then
+        If (opcode = "5D") Then
             mnemonic = "MOV E,L"
         End If
-        If (a = "5E") Then
+        If (opcode = "5E") Then
             mnemonic = "MOV E,M"
         End If
-        If (a = "5F") Then
+        If (opcode = "5F") Then
             mnemonic = "MOV E,A"
         End If
-        If (a = "60") Then
+        If (opcode = "60") Then
             mnemonic = "MOV H,B"
         End If
-        If (a = "61") Then
+        If (opcode = "61") Then
             mnemonic = "MOV H,C"
         End If
-        If (a = "62") Then
+        If (opcode = "62") Then
             mnemonic = "MOV H,D"
         End If
-        If (a = "63") Then
+        If (opcode = "63") Then
             mnemonic = "MOV H,E"
         End If
-        If (a = "64") Then
+        If (opcode = "64") Then
             mnemonic = "MOV H,H"
         End If
-        If (a = "65") Then
+        If (opcode = "65") Then
             mnemonic = "MOV H,L"
         End If
-        If (a = "66") Then
+        If (opcode = "66") Then
             mnemonic = "MOV H,M"
         End If
-        If (a = "67") Then
+        If (opcode = "67") Then
             mnemonic = "MOV H,A"
         End If
-        If (a = "68") Then
+        If (opcode = "68") Then
             mnemonic = "MOV L,B"
         End If
-        If (a = "69") Then
+        If (opcode = "69") Then
             mnemonic = "MOV L,C"
         End If
-        If (a = "6A") Then
+        If (opcode = "6A") Then
             mnemonic = "MOV L,D"
         End If
-        If (a = "6B") Then
+        If (opcode = "6B") Then
             mnemonic = "MOV L,E"
         End If
-        If (a = "6C") Then
+        If (opcode = "6C") Then
             mnemonic = "MOV L,H"
         End If
-        If (a = "6D") Then
+        If (opcode = "6D") Then
             mnemonic = "MOV L,L"
         End If
-        If (a = "6E") Then
+        If (opcode = "6E") Then
             mnemonic = "MOV L,M"
         End If
-        If (a = "6F") Then
+        If (opcode = "6F") Then
             mnemonic = "MOV L,A"
         End If
-        If (a = "70") Then
+        If (opcode = "70") Then
             mnemonic = "MOV M,B"
         End If
-        If (a = "71") Then
+        If (opcode = "71") Then
             mnemonic = "MOV M,C"
         End If
-        If (a = "72") Then
+        If (opcode = "72") Then
             mnemonic = "MOV M,D"
         End If
-        If (a = "73") Then
+        If (opcode = "73") Then
             mnemonic = "MOV M,E"
         End If
-        If (a = "74") Then
+        If (opcode = "74") Then
             mnemonic = "MOV M,H"
         End If
-        If (a = "75") Then
+        If (opcode = "75") Then
             mnemonic = "MOV M,L"
         End If
         ' This is the slot the MOV pattern would give to MOV M,M (40 + 8*6 + 6 = 76 hex). It
         ' returns "HLT" instead, so "76" never yields a MOV.
-        If (a = "76") Then
+        If (opcode = "76") Then
             mnemonic = "HLT"
         End If
-        If (a = "77") Then
+        If (opcode = "77") Then
             mnemonic = "MOV M,A"
         End If
-        If (a = "78") Then
+        If (opcode = "78") Then
             mnemonic = "MOV A,B"
         End If
-        If (a = "79") Then
+        If (opcode = "79") Then
             mnemonic = "MOV A,C"
         End If
-        If (a = "7A") Then
+        If (opcode = "7A") Then
             mnemonic = "MOV A,D"
         End If
-        If (a = "7B") Then
+        If (opcode = "7B") Then
             mnemonic = "MOV A,E"
         End If
-        If (a = "7C") Then
+        If (opcode = "7C") Then
             mnemonic = "MOV A,H"
         End If
-        If (a = "7D") Then
+        If (opcode = "7D") Then
             mnemonic = "MOV A,L"
         End If
-        If (a = "7E") Then
+        If (opcode = "7E") Then
             mnemonic = "MOV A,M"
         End If
-        If (a = "7F") Then
+        If (opcode = "7F") Then
             mnemonic = "MOV A,A"
         End If
         ' From 80 to BF each operation takes 8 consecutive codes in the same B..A register order:
         ' ADD, ADC, SUB, SBB, ANA, XRA, ORA, CMP. For example 9A = 98 + 2 gives SBB D.
-        If (a = "80") Then
+        If (opcode = "80") Then
             mnemonic = "ADD B"
         End If
-        If (a = "81") Then
+        If (opcode = "81") Then
             mnemonic = "ADD C"
         End If
-        If (a = "82") Then
+        If (opcode = "82") Then
             mnemonic = "ADD D"
         End If
-        If (a = "83") Then
+        If (opcode = "83") Then
             mnemonic = "ADD E"
         End If
-        If (a = "84") Then
+        If (opcode = "84") Then
             mnemonic = "ADD H"
         End If
-        If (a = "85") Then
+        If (opcode = "85") Then
             mnemonic = "ADD L"
         End If
-        If (a = "86") Then
+        If (opcode = "86") Then
             mnemonic = "ADD M"
         End If
-        If (a = "87") Then
+        If (opcode = "87") Then
             mnemonic = "ADD A"
         End If
-        If (a = "88") Then
+        If (opcode = "88") Then
             mnemonic = "ADC B"
         End If
-        If (a = "89") Then
+        If (opcode = "89") Then
             mnemonic = "ADC C"
         End If
-        If (a = "8A") Then
+        If (opcode = "8A") Then
             mnemonic = "ADC D"
         End If
-        If (a = "8B") Then
+        If (opcode = "8B") Then
             mnemonic = "ADC E"
         End If
-        If (a = "8C") Then
+        If (opcode = "8C") Then
             mnemonic = "ADC H"
         End If
-        If (a = "8D") Then
+        If (opcode = "8D") Then
             mnemonic = "ADC L"
         End If
-        If (a = "8E") Then
+        If (opcode = "8E") Then
             mnemonic = "ADC M"
         End If
-        If (a = "8F") Then
+        If (opcode = "8F") Then
             mnemonic = "ADC A"
         End If
-        If (a = "90") Then
+        If (opcode = "90") Then
             mnemonic = "SUB B"
         End If
-        If (a = "91") Then
+        If (opcode = "91") Then
             mnemonic = "SUB C"
         End If
-        If (a = "92") Then
+        If (opcode = "92") Then
             mnemonic = "SUB D"
         End If
-        If (a = "93") Then
+        If (opcode = "93") Then
             mnemonic = "SUB E"
         End If
-        If (a = "94") Then
+        If (opcode = "94") Then
             mnemonic = "SUB H"
         End If
-        If (a = "95") Then
+        If (opcode = "95") Then
             mnemonic = "SUB L"
         End If
-        If (a = "96") Then
+        If (opcode = "96") Then
             mnemonic = "SUB M"
         End If
-        If (a = "97") Then
+        If (opcode = "97") Then
             mnemonic = "SUB A"
         End If
-        If (a = "98") Then
+        If (opcode = "98") Then
             mnemonic = "SBB B"
         End If
-        If (a = "99") Then
+        If (opcode = "99") Then
             mnemonic = "SBB C"
         End If
-        If (a = "9A") Then
+        If (opcode = "9A") Then
             mnemonic = "SBB D"
         End If
-        If (a = "9B") Then
+        If (opcode = "9B") Then
             mnemonic = "SBB E"
         End If
-        If (a = "9C") Then
+        If (opcode = "9C") Then
             mnemonic = "SBB H"
         End If
-        If (a = "9D") Then
+        If (opcode = "9D") Then
             mnemonic = "SBB L"
         End If
-        If (a = "9E") Then
+        If (opcode = "9E") Then
             mnemonic = "SBB M"
         End If
-        If (a = "9F") Then
+        If (opcode = "9F") Then
             mnemonic = "SBB A"
         End If
-        If (a = "A0") Then
+        If (opcode = "A0") Then
             mnemonic = "ANA B"
         End If
-        If (a = "A1") Then
+        If (opcode = "A1") Then
             mnemonic = "ANA C"
         End If
-        If (a = "A2") Then
+        If (opcode = "A2") Then
             mnemonic = "ANA D"
         End If
-        If (a = "A3") Then
+        If (opcode = "A3") Then
             mnemonic = "ANA E"
         End If
-        If (a = "A4") Then
+        If (opcode = "A4") Then
             mnemonic = "ANA H"
         End If
-        If (a = "A5") Then
+        If (opcode = "A5") Then
             mnemonic = "ANA L"
         End If
-        If (a = "A6") Then
+        If (opcode = "A6") Then
             mnemonic = "ANA M"
         End If
-        If (a = "A7") Then
+        If (opcode = "A7") Then
             mnemonic = "ANA A"
         End If
-        If (a = "A8") Then
+        If (opcode = "A8") Then
             mnemonic = "XRA B"
         End If
-        If (a = "A9") Then
+        If (opcode = "A9") Then
             mnemonic = "XRA C"
         End If
-        If (a = "AA") Then
+        If (opcode = "AA") Then
             mnemonic = "XRA D"
         End If
-        If (a = "AB") Then
+        If (opcode = "AB") Then
             mnemonic = "XRA E"
         End If
-        If (a = "AC") Then
+        If (opcode = "AC") Then
             mnemonic = "XRA H"
         End If
-        If (a = "AD") Then
+        If (opcode = "AD") Then
             mnemonic = "XRA L"
         End If
-        If (a = "AE") Then
+        If (opcode = "AE") Then
             mnemonic = "XRA M"
         End If
-        If (a = "AF") Then
+        If (opcode = "AF") Then
             mnemonic = "XRA A"
         End If
-        If (a = "B0") Then
+        If (opcode = "B0") Then
             mnemonic = "ORA B"
         End If
-        If (a = "B1") Then
+        If (opcode = "B1") Then
             mnemonic = "ORA C"
         End If
-        If (a = "B2") Then
+        If (opcode = "B2") Then
             mnemonic = "ORA D"
         End If
-        If (a = "B3") Then
+        If (opcode = "B3") Then
             mnemonic = "ORA E"
         End If
-        If (a = "B4") Then
+        If (opcode = "B4") Then
             mnemonic = "ORA H"
         End If
-        If (a = "B5") Then
+        If (opcode = "B5") Then
             mnemonic = "ORA L"
         End If
-        If (a = "B6") Then
+        If (opcode = "B6") Then
             mnemonic = "ORA M"
         End If
-        If (a = "B7") Then
+        If (opcode = "B7") Then
             mnemonic = "ORA A"
         End If
-        If (a = "B8") Then
+        If (opcode = "B8") Then
             mnemonic = "CMP B"
         End If
-        If (a = "B9") Then
+        If (opcode = "B9") Then
             mnemonic = "CMP C"
         End If
-        If (a = "BA") Then
+        If (opcode = "BA") Then
             mnemonic = "CMP D"
         End If
-        If (a = "BB") Then
+        If (opcode = "BB") Then
             mnemonic = "CMP E"
         End If
-        If (a = "BC") Then
+        If (opcode = "BC") Then
             mnemonic = "CMP H"
         End If
-        If (a = "BD") Then
+        If (opcode = "BD") Then
             mnemonic = "CMP L"
         End If
-        If (a = "BE") Then
+        If (opcode = "BE") Then
             mnemonic = "CMP M"
         End If
-        If (a = "BF") Then
+        If (opcode = "BF") Then
             mnemonic = "CMP A"
         End If
         ' From C0 the conditional forms repeat every 8 codes through NZ, Z, NC, C, PO, PE, P, M.
         ' Returns sit at C0 + 8n, jumps at C2 + 8n and calls at C4 + 8n. For example E2 = C2 + 8*4
         ' gives JPO.
-        If (a = "C0") Then
+        If (opcode = "C0") Then
             mnemonic = "RNZ"
         End If
-        If (a = "C1") Then
+        If (opcode = "C1") Then
             mnemonic = "POP B"
         End If
-        If (a = "C2") Then
+        If (opcode = "C2") Then
             mnemonic = "JNZ"
         End If
-        If (a = "C3") Then
+        If (opcode = "C3") Then
             mnemonic = "JMP"
         End If
-        If (a = "C4") Then
+        If (opcode = "C4") Then
             mnemonic = "CNZ"
         End If
-        If (a = "C5") Then
+        If (opcode = "C5") Then
             mnemonic = "PUSH B"
         End If
-        If (a = "C6") Then
+        If (opcode = "C6") Then
             mnemonic = "ADI"
         End If
-        If (a = "C7") Then
+        If (opcode = "C7") Then
             ' RST n sits at C7 + 8n, so DF = C7 + 8*3 returns RST 3.
             mnemonic = "RST 0"
         End If
-        If (a = "C8") Then
+        If (opcode = "C8") Then
             mnemonic = "RZ"
         End If
-        If (a = "C9") Then
+        If (opcode = "C9") Then
             mnemonic = "RET"
         End If
-        If (a = "CA") Then
+        If (opcode = "CA") Then
             mnemonic = "JZ"
         End If
-        If (a = "CC") Then
+        If (opcode = "CC") Then
             mnemonic = "CZ"
         End If
-        If (a = "CD") Then
+        If (opcode = "CD") Then
             mnemonic = "CALL"
         End If
-        If (a = "CE") Then
+        If (opcode = "CE") Then
             mnemonic = "ACI"
         End If
-        If (a = "CF") Then
+        If (opcode = "CF") Then
             mnemonic = "RST 1"
         End If
-        If (a = "D0") Then
+        If (opcode = "D0") Then
             mnemonic = "RNC"
         End If
-        If (a = "D1") Then
+        If (opcode = "D1") Then
             mnemonic = "POP D"
         End If
-        If (a = "D2") Then
+        If (opcode = "D2") Then
             mnemonic = "JNC"
         End If
-        If (a = "D3") Then
+        If (opcode = "D3") Then
             mnemonic = "OUT"
         End If
-        If (a = "D4") Then
+        If (opcode = "D4") Then
             mnemonic = "CNC"
         End If
-        If (a = "D5") Then
+        If (opcode = "D5") Then
             mnemonic = "PUSH D"
         End If
-        If (a = "D6") Then
+        If (opcode = "D6") Then
             mnemonic = "SUI"
         End If
-        If (a = "D7") Then
+        If (opcode = "D7") Then
             mnemonic = "RST 2"
         End If
-        If (a = "D8") Then
+        If (opcode = "D8") Then
             mnemonic = "RC"
         End If
-        If (a = "DA") Then
+        If (opcode = "DA") Then
             mnemonic = "JC"
         End If
-        If (a = "DB") Then
+        If (opcode = "DB") Then
             mnemonic = "IN"
         End If
         ' The text "CC" here is the call-on-carry mnemonic, returned for the key "DC". The key
         ' "CC" itself returns "CZ".
-        If (a = "DC") Then
+        If (opcode = "DC") Then
             mnemonic = "CC"
         End If
-        If (a = "DE") Then
+        If (opcode = "DE") Then
             mnemonic = "SBI"
         End If
-        If (a = "DF") Then
+        If (opcode = "DF") Then
             mnemonic = "RST 3"
         End If
-        If (a = "E0") Then
+        If (opcode = "E0") Then
             mnemonic = "RPO"
         End If
-        If (a = "E1") Then
+        If (opcode = "E1") Then
             mnemonic = "POP H"
         End If
-        If (a = "E2") Then
+        If (opcode = "E2") Then
             mnemonic = "JPO"
         End If
-        If (a = "E3") Then
+        If (opcode = "E3") Then
             mnemonic = "XTHL"
         End If
-        If (a = "E4") Then
+        If (opcode = "E4") Then
             mnemonic = "CPO"
         End If
-        If (a = "E5") Then
+        If (opcode = "E5") Then
             mnemonic = "PUSH H"
         End If
-        If (a = "E6") Then
+        If (opcode = "E6") Then
             mnemonic = "ANI"
         End If
-        If (a = "E7") Then
+        If (opcode = "E7") Then
             mnemonic = "RST 4"
         End If
-        If (a = "E8") Then
+        If (opcode = "E8") Then
             mnemonic = "RPE"
         End If
-        If (a = "E9") Then
+        If (opcode = "E9") Then
             mnemonic = "PCHL"
         End If
-        If (a = "EA") Then
+        If (opcode = "EA") Then
             mnemonic = "JPE"
         End If
-        If (a = "EB") Then
+        If (opcode = "EB") Then
             mnemonic = "XCHG"
         End If
-        If (a = "EC") Then
+        If (opcode = "EC") Then
             mnemonic = "CPE"
         End If
-        If (a = "EE") Then
+        If (opcode = "EE") Then
             mnemonic = "XRI"
         End If
-        If (a = "EF") Then
+        If (opcode = "EF") Then
             mnemonic = "RST 5"
         End If
-        If (a = "F0") Then
+        If (opcode = "F0") Then
             mnemonic = "RP"
         End If
-        If (a = "F1") Then
+        If (opcode = "F1") Then
             mnemonic = "POP PSW"
         End If
-        If (a = "F2") Then
+        If (opcode = "F2") Then
             mnemonic = "JP"
         End If
-        If (a = "F3") Then
+        If (opcode = "F3") Then
             mnemonic = "DI"
         End If
-        If (a = "F4") Then
+        If (opcode = "F4") Then
             mnemonic = "CP"
         End If
-        If (a = "F5") Then
+        If (opcode = "F5") Then
             mnemonic = "PUSH PSW"
         End If
-        If (a = "F6") Then
+        If (opcode = "F6") Then
             mnemonic = "ORI"
         End If
-        If (a = "F7") Then
+        If (opcode = "F7") Then
             mnemonic = "RST 6"
         End If
-        If (a = "F8") Then
+        If (opcode = "F8") Then
             mnemonic = "RM"
         End If
-        If (a = "F9") Then
+        If (opcode = "F9") Then
             mnemonic = "SPHL"
         End If
-        If (a = "FA") Then
+        If (opcode = "FA") Then
             mnemonic = "JM"
         End If
-        If (a = "FB") Then
+        If (opcode = "FB") Then
             mnemonic = "EI"
         End If
-        If (a = "FC") Then
+        If (opcode = "FC") Then
             mnemonic = "CM"
         End If
-        If (a = "FE") Then
+        If (opcode = "FE") Then
             mnemonic = "CPI"
         End If
-        If (a = "FF") Then
+        If (opcode = "FF") Then
             mnemonic = "RST 7"
         End If
         Return mnemonic

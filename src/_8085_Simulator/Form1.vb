@@ -36,7 +36,7 @@ Partial Public Class Form1
     Public FS As Boolean
     Public FP As Boolean
     Public STACKP As Long
-    Public MODDE As Boolean
+    Public SIMPLEMODE As Boolean
     Public MSTATE As Boolean
     Public ESTATE As Boolean
     ''' <summary>
@@ -45,7 +45,6 @@ Partial Public Class Form1
     Public FULLSIZE As Size
 
     Public Sub openfile(ByVal filePath As String)
-        Dim emptyArgs As System.EventArgs
         ' Any runtime error, such as a missing file or a bad field, is reported once at L0. State
         ' loaded before the error stays as it is.
         On Error GoTo L0
@@ -76,7 +75,7 @@ Partial Public Class Form1
             MsgBox("The file you are trying to open is not in the correct format or not exit")
             Exit Sub
         End If
-        Button5_Click(filePath, emptyArgs)
+        Button5_Click(filePath, EventArgs.Empty)
         VScrollBar1.Minimum = Val(parts(0))
         VScrollBar1.Maximum = Val(parts(1))
         NumericUpDown1.Value = Val(parts(2))
@@ -150,8 +149,7 @@ Partial Public Class Form1
             addr += 1
             count += 1
         Loop
-        dv(1)
-        count = DataGridView1.Rows.Count
+        disassemble(1)
         upmem(mstart1)
         DataGridView1.Refresh()
         SETFO(TOINT(TextBox487.Text))
@@ -196,12 +194,12 @@ L0:
     ''' <summary>
     ''' Returns the text before the first space, or the whole string if it has no space.
     ''' </summary>
-    Function filterinstruction(ByVal qw As String) As String
-        Dim w As Char
+    Function filterinstruction(ByVal instruction As String) As String
+        Dim ch As Char
         filterinstruction = ""
-        For Each w In qw
-            If w = " " Then Exit For
-            filterinstruction += w
+        For Each ch In instruction
+            If ch = " " Then Exit For
+            filterinstruction += ch
         Next
         Return filterinstruction
     End Function
@@ -267,13 +265,13 @@ L0:
             Me.Top = Screen.PrimaryScreen.WorkingArea.Height / 2 - (Me.Height / 2)
             Me.Left = Screen.PrimaryScreen.WorkingArea.Width / 2 - (Me.Width / 2)
             Me.StartPosition = FormStartPosition.CenterParent
-            MODDE = True
+            SIMPLEMODE = True
             MSTATE = False
             ESTATE = False
             Button10.Visible = False
             Button11.Visible = False
         End If
-        Dim WA As String
+        Dim filePath As String
         mmin = TOINT(GETFROMFILE(1))
         NumericUpDown1.Value = Val(GETFROMFILE(3))
         ' The span covers 8193 addresses, both ends included. For example, mmin 4000h (16384)
@@ -281,8 +279,7 @@ L0:
         mmax = mmin + 8192
         For address As Long = mmin To mmax
 
-            ' The string "00" converts to 0.
-            m(address) = "00"
+            m(address) = 0
 
         Next address
         VScrollBar1.Minimum = mmin
@@ -313,17 +310,15 @@ L0:
         DataGridView1.Columns(1).ReadOnly = False
         DataGridView1.Columns(2).ReadOnly = False
 
-        dv(1)
+        disassemble(1)
         ' The command line is taken to be a quoted path. Mid drops the first and last characters,
         ' so "C:\p\a.txt" with its quotes becomes C:\p\a.txt.
         If Len(Command) > 6 Then
-            WA = Command()
-            WA = Mid(Command(), 2, Len(WA) - 2)
-            Me.Text = WA
-            openfile(WA)
+            filePath = Mid(Command(), 2, Len(Command()) - 2)
+            Me.Text = filePath
+            openfile(filePath)
         End If
-        ' 4300h is 17152.
-        STACKP = TOINT("4300")
+        STACKP = &H4300
     End Sub
     ''' <summary>
     ''' Only uppercase A–F are accepted, so lowercase digits give -1. Main2 is kept uppercase by
@@ -375,22 +370,22 @@ L0:
         tohex += Hex(number)
         Return tohex
     End Function
-    Sub exexcute(ByVal start As Long)
+    Sub execute(ByVal start As Long)
         Main2.Enabled = False
         Main2.Text = "Executing..."
 
         Button4.BackgroundImage = Button7.BackgroundImage
         executing = start
-        ' When MODDE is set, EXECUTEMODE runs before this method returns. Otherwise Timer2 is only
-        ' started, so the lines below reset the display while execution is still pending.
-        If MODDE Then
+        ' When SIMPLEMODE is set, EXECUTEMODE runs before this method returns. Otherwise Timer2 is
+        ' only started, so the lines below reset the display while execution is still pending.
+        If SIMPLEMODE Then
             EXECUTEMODE()
         Else
             Timer2.Enabled = True
         End If
         Main2.Enabled = True
         Main2.Text = "#"
-        dv(1)
+        disassemble(1)
         STACKP = -1
     End Sub
     Private Sub Main2_KeyDown(ByVal sender As System.Object, ByVal ke As System.Windows.Forms.KeyEventArgs) Handles Main2.KeyDown
@@ -496,7 +491,7 @@ L0:
                 Main2.Text = "#"
                 Main1.Text = "Micro 85 EB"
             ElseIf Strings.Left(Main2.Text, 2) = "#G" And TOINT(Strings.Right(Main2.Text, 4)) <> -1 Then
-                exexcute(TOINT(Strings.Right(Main2.Text, 4)))
+                execute(TOINT(Strings.Right(Main2.Text, 4)))
                 Main2.Text = "#"
                 Main1.Text = "Go Execute"
             ElseIf Strings.Left(Main2.Text, 3) = "#M " And TOINT(Mid(Main2.Text, 4, 4)) <> -1 And TOINT(Mid(Main2.Text, 9, 4)) <> -1 And TOINT(Strings.Right(Main2.Text, 4)) <> -1 Then
@@ -542,7 +537,7 @@ L0:
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Button4.Click
-        exexcute(TOINT(TextBox487.Text))
+        execute(TOINT(TextBox487.Text))
     End Sub
 
     ''' <summary>
@@ -635,7 +630,7 @@ L0:
         Next
         Array.Clear(LABELS, 0, LABELS.Length)
         LABELSP = 0
-        dv(1)
+        disassemble(1)
         DataGridView1.Refresh()
         upmem(mstart1)
     End Sub
