@@ -1107,7 +1107,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' TextBox155 is the last cell handled here, at offset 154. Across the file the handlers cover
-    ''' mstart1 + 61 through mstart1 + 154, which is 94 addresses. Both m and musing must have an
+    ''' mstart1 through mstart1 + 154, which is 155 addresses. Both m and musing must have an
     ''' element at index mstart1 + 154 for every value mstart1 can take.
     ''' </summary>
     Private Sub TextBox155_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox155.LostFocus

@@ -4,8 +4,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' This handler, like every TextBoxN handler below it, writes the box's value into the cell at
-    ''' offset N minus one from mstart1. TextBox250 therefore writes offset 249 and TextBox343
-    ''' writes offset 342, so this run of handlers covers 94 consecutive cells. If any one mapping
+    ''' offset N minus one from mstart1. TextBox250 therefore writes offset 249 and TextBox419
+    ''' writes offset 418, so this run of handlers covers 170 consecutive cells. If any one mapping
     ''' is renumbered, that box edits its neighbour's cell and the two boxes stop matching.
     ''' </summary>
     Private Sub TextBox250_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox250.LostFocus
